@@ -1,0 +1,14 @@
+namespace BusinessLogicLayer.My
+{
+    using Microsoft.VisualBasic.ApplicationServices;
+    using Microsoft.VisualBasic.CompilerServices;
+
+    [global::System.CodeDom.Compiler.GeneratedCodeAttribute("MyTemplate", "8.0.0.0"), global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Never)]
+    internal class MyApplication : Microsoft.VisualBasic.ApplicationServices.ApplicationBase
+    {
+        [global::System.Diagnostics.DebuggerNonUserCode]
+        public MyApplication()
+        {
+        }
+    }
+}
