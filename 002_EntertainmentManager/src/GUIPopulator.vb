@@ -47,7 +47,7 @@ Friend NotInheritable Class GUIPopulator
         Try
             With myFormMain
                 Select Case "DemoString"
-                    Case eEntertainmentType.Muvees.ToString.ToLower
+                    Case eEntertainmentType.Muvee.ToString.ToLower
                         .mnuToggleMuvees.Checked = True
                     Case eEntertainmentType.TVSeries.ToString.ToLower
                         .mnuToggleTVSeries.Checked = True
@@ -77,9 +77,9 @@ Friend NotInheritable Class GUIPopulator
             objBLMain = New BLMain(BLMain.eInitMode.Settings)
             With myFormDetails
                 Select Case iActionMode
-                    Case eActionModes.AddNew
+                    Case eActionModes.mNew
                         bRaiseDefault = True
-                    Case eActionModes.Modify
+                    Case eActionModes.mEdit
                         bRaiseDefault = False
                 End Select
 
@@ -104,7 +104,7 @@ Friend NotInheritable Class GUIPopulator
                 FillDetailsFields(myFormDetails)
 
                 Select Case iEntertainmentType
-                    Case eEntertainmentType.Muvees
+                    Case eEntertainmentType.Muvee
                         .lblInstruction.Text = "Enter details of Movie"
                         .pnlTVSeries.Enabled = False
                     Case eEntertainmentType.TVSeries
@@ -125,7 +125,7 @@ Friend NotInheritable Class GUIPopulator
     Public Sub FillDetailsFields(ByRef myFormDetails As frmDetails)
         Try
             With myFormDetails
-                If iActionMode = eActionModes.AddNew Then
+                If iActionMode = eActionModes.mNew Then
                     .txtTitle.Text = ""
                     .txtAltTitle.Text = ""
                     .mskRatingImdb.Text = "0.0"
@@ -151,7 +151,7 @@ Friend NotInheritable Class GUIPopulator
                     .txtPlot.Text = ""
                     .txtCast.Text = ""
                     .txtNotes.Text = ""
-                ElseIf iActionMode = eActionModes.Modify Then
+                ElseIf iActionMode = eActionModes.mEdit Then
                     '==== Populate field values from DB
                 End If
             End With
@@ -171,10 +171,10 @@ Friend NotInheritable Class GUIPopulator
                 For Each dr As DataRow In dtSettingsMeta.Rows
                     sMeta = dr("Meta").ToString
                     Select Case sMeta
-                        Case eRangeMeta.Discs.ToString
-                            InitializeRanges(dtSettingsMain, eRangeMeta.Discs, .numNDiscsMin, .numNDiscsDef, .numNDiscsMax, .tooltipSettings)
-                        Case eRangeMeta.Window.ToString
-                            InitializeRanges(dtSettingsMain, eRangeMeta.Window, .numRelYrMin, .numRelYrDef, .numRelYrMax, .tooltipSettings)
+                        Case eRangeMeta.nDiscs.ToString
+                            InitializeRanges(dtSettingsMain, eRangeMeta.nDiscs, .numNDiscsMin, .numNDiscsDef, .numNDiscsMax, .tooltipSettings)
+                        Case eRangeMeta.ReleaseYear.ToString
+                            InitializeRanges(dtSettingsMain, eRangeMeta.ReleaseYear, .numRelYrMin, .numRelYrDef, .numRelYrMax, .tooltipSettings)
                         Case eRangeMeta.Runtime.ToString
                             InitializeRanges(dtSettingsMain, eRangeMeta.Runtime, .numRuntimeMin, .numRuntimeDef, .numRuntimeMax, .tooltipSettings)
                         Case eRangeMeta.TVSeason.ToString
@@ -599,7 +599,7 @@ Friend NotInheritable Class GUIPopulator
 
                 With myFormMain
                     Select Case iEntertainmentType
-                        Case eEntertainmentType.Muvees
+                        Case eEntertainmentType.Muvee
                             myFormMain.statusSearchMode.Text = "Search Mode: Muvees"
                             sSelectSQL = "SELECT *"
                         Case eEntertainmentType.TVSeries
@@ -688,9 +688,9 @@ Friend NotInheritable Class GUIPopulator
         Try
             With myFormSettings
                 Select Case iRangeMeta
-                    Case eRangeMeta.Discs
+                    Case eRangeMeta.nDiscs
                         AssignRanges(iRangeType, .numNDiscsMin, .numNDiscsDef, .numNDiscsMax, .tooltipSettings)
-                    Case eRangeMeta.Window
+                    Case eRangeMeta.ReleaseYear
                         AssignRanges(iRangeType, .numRelYrMin, .numRelYrDef, .numRelYrMax, .tooltipSettings)
                     Case eRangeMeta.Runtime
                         AssignRanges(iRangeType, .numRuntimeMin, .numRuntimeDef, .numRuntimeMax, .tooltipSettings)
@@ -905,10 +905,10 @@ Friend NotInheritable Class GUIPopulator
             objBLMain = New BLMain(BLMain.eInitMode.Users)
             With myFormLogin
                 Select Case iAccessType
-                    Case frmLogin.eAccessType.Mediate
+                    Case frmLogin.eAccessType.Retrieve
 
 
-                    Case frmLogin.eAccessType.NewUser
+                    Case frmLogin.eAccessType.Request
                         dBandWdth = 0
                         Try
 
@@ -924,7 +924,7 @@ Friend NotInheritable Class GUIPopulator
                         End Try
                     Case frmLogin.eAccessType.Login
 
-                    Case frmLogin.eAccessType.ChangeDefaultPassword
+                    Case frmLogin.eAccessType.ChangeDefault
                         dBandWdth = 0
                         Try
                             bPswdMismtch = .txtChngDefPswd.Text.Equals(.txtChngDefPswdRetype.Text)

@@ -59,7 +59,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
     Private WithEvents tmrNow As System.Windows.Forms.Timer
     '''<summary>Search results table from the DB.</summary>
     Private WithEvents DsSearchBindingSource As BindingSource
-    Private WithEvents MuveeDetailsViewTableAdapter As dsMuveeTableAdapters.MuveeDetailsViewTableAdapter
+    Private WithEvents MuveeDetailsViewTableAdapter As dsSearchTableAdapters.MuveeDetailsViewTableAdapter
 #End Region
 
 
@@ -135,13 +135,13 @@ Partial Public NotInheritable Class frmEntertainmentMgr
     ''' </summary>
     Public Shared tOptionsMain As DataTable
 
-    Dim sSearchSQL As String = ""
+    Friend sSearchSQL As String = ""
     ''' <summary>
     ''' The suggestion and watchlist SQL start as a single space, while the search SQL starts empty.
     ''' Code that tests these for emptiness sees the two kinds differently.
     ''' </summary>
-    Dim sSuggestionSQL As String = " "
-    Dim sWatchlistSQL As String = " "
+    Friend sSuggestionSQL As String = " "
+    Friend sWatchlistSQL As String = " "
 
     Private WithEvents DsWatchlistBindingSource As BindingSource
     Private WithEvents dsWatchlist As dsWatchlist

@@ -229,7 +229,7 @@ Partial NotInheritable Class frmEntertainmentMgr
         Me.txtPreviewPKey = New System.Windows.Forms.TextBox()
         Me.tooltipMain = New System.Windows.Forms.ToolTip(Me.components)
         Me.lstSuggestions = New System.Windows.Forms.ListBox()
-        Me.MuveeDetailsViewTableAdapter = New EntertainmentManager.dsMuveeTableAdapters.MuveeDetailsViewTableAdapter()
+        Me.MuveeDetailsViewTableAdapter = New EntertainmentManager.dsSearchTableAdapters.MuveeDetailsViewTableAdapter()
         Me.tmrSuggestion = New System.Windows.Forms.Timer(Me.components)
         Me.pnlHideControls = New System.Windows.Forms.Panel()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()

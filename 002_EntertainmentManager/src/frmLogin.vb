@@ -96,12 +96,12 @@ Friend NotInheritable Class frmLogin
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Dim oBL As BusinessLogicLayer.BLMain, dtTemp As DataTable, bValidated As Boolean
+        Dim oBL As SecurityManagementLayer.SLValidations, dtTemp As DataTable, bValidated As Boolean
         Dim sApprovalType As String, sApprovalComments As String
         Dim sMessageBoxString As String
 
         Try
-            oBL = New BusinessLogicLayer.BLMain(BusinessLogicLayer.BLMain.eInitMode.Normal)
+            oBL = New SecurityManagementLayer.SLValidations
             dtTemp = New DataTable
             ' An unknown user name returns before ValidateCredentials is called, so no credential
             ' check or approval lookup happens for it.
@@ -121,9 +121,9 @@ Friend NotInheritable Class frmLogin
             Select Case sApprovalType.ToUpper
                 Case eApprovalType.Pending.ToString.ToUpper
                     MessageBox.Show("Your request is still " & sApprovalType.ToLower & " with the administrator!" & vbTab & vbCrLf & "Please try again later..", "Access", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                Case eApprovalType.Requested.ToString.ToUpper
+                Case eApprovalType.Revoked.ToString.ToUpper
                     MessageBox.Show("Your access has been " & sApprovalType & " with comments:" & vbCrLf & sApprovalComments, "Access", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                Case eApprovalType.Denied.ToString.ToUpper
+                Case eApprovalType.Rejected.ToString.ToUpper
                     MessageBox.Show("Your access has been " & sApprovalType & " with comments:" & vbCrLf & sApprovalComments, "Access", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 ' Approved and Admin share this path, and only Admin gets the welcome message. Any
                 ' state not listed falls through with no message and leaves the form open.
@@ -232,13 +232,13 @@ Friend NotInheritable Class frmLogin
 
 
     Private Sub btnRetrievePassword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetrievePassword.Click
-        Dim oBL As BusinessLogicLayer.BLMain
+        Dim oBL As SecurityManagementLayer.SLValidations
         Dim oPopulator As GUIPopulator
         Dim bRetrieveStatus As Boolean = False
         Dim sMessageBoxString As String
         Try
             oPopulator = New GUIPopulator
-            oBL = New BusinessLogicLayer.BLMain(BusinessLogicLayer.BLMain.eInitMode.Normal)
+            oBL = New SecurityManagementLayer.SLValidations
             bRetrieveStatus = oBL.ResetPassword(txtResetUserName.Text, _
                                             cmbResetSecQues.Text, _
                                             txtResetSecAns.Text)
@@ -391,13 +391,13 @@ Friend NotInheritable Class frmLogin
 
 
     Private Sub btnRequestAccess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRequestAccess.Click
-        Dim oBL As BusinessLogicLayer.BLMain
+        Dim oBL As SecurityManagementLayer.SLValidations
         Dim oPopulator As GUIPopulator
         Dim bValidated As Boolean = False
         Dim sMessageBoxString As String
         Dim dResult As DialogResult
         Try
-            oBL = New BusinessLogicLayer.BLMain(BusinessLogicLayer.BLMain.eInitMode.Normal)
+            oBL = New SecurityManagementLayer.SLValidations
             oPopulator = New GUIPopulator
             ' AndAlso means CreateNewUser is called only when the name is not already taken. An
             ' existing name counts as a failed registration.
@@ -479,9 +479,9 @@ Friend NotInheritable Class frmLogin
 
 
     Private Sub btnChngDefPswdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChngDefPswdOK.Click
-        Dim oBLMAIN As BusinessLogicLayer.BLMain
+        Dim oBLMAIN As SecurityManagementLayer.SLValidations
         Try
-            oBLMAIN = New BusinessLogicLayer.BLMain(BusinessLogicLayer.BLMain.eInitMode.Normal)
+            oBLMAIN = New SecurityManagementLayer.SLValidations
             ' This Try has no Catch, so unlike the other handlers, an error here is not passed to
             ' ThrowBLException and goes to the application's unhandled-exception handling.
             oBLMAIN.ChangeDefaultPassword(txtUserName.Text)
@@ -491,9 +491,9 @@ Friend NotInheritable Class frmLogin
     End Sub
 
     Private Sub btnChngDefPswdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChngDefPswdCancel.Click
-        Dim oBL As BusinessLogicLayer.BLMain, sMessageBoxString As String, dtTemp As DataTable, iNeedsPswdChng As Integer, sUserName As String
+        Dim oBL As SecurityManagementLayer.SLValidations, sMessageBoxString As String, dtTemp As DataTable, iNeedsPswdChng As Integer, sUserName As String
         Try
-            oBL = New BusinessLogicLayer.BLMain(BusinessLogicLayer.BLMain.eInitMode.Normal)
+            oBL = New SecurityManagementLayer.SLValidations
             dtTemp = New DataTable
             sUserName = txtUserName.Text
             If dtTemp.Select("NeedsPswdChng = " & iNeedsPswdChng.ToString).Length = 0 Then

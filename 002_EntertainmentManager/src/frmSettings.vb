@@ -186,7 +186,7 @@ Friend NotInheritable Class frmSettings
         Dim objGUI As GUIPopulator
         Try
             objGUI = New GUIPopulator(Me) ' Instantiate GUIPopulator for settings Class
-            objGUI.AdjustRanges(Me, eRangeMeta.NDiscs, eRangeType.Min)
+            objGUI.AdjustRanges(Me, eRangeMeta.NDiscs, eRangeType.Minimum)
         Catch ex As Exception
             ThrowBLException(ex, "EntertainmentManager.frmSettings.numNDiscsMin_ValueChanged", True)
         Finally
@@ -198,7 +198,7 @@ Friend NotInheritable Class frmSettings
         Dim objGUI As GUIPopulator
         Try
             objGUI = New GUIPopulator(Me) ' Instantiate GUIPopulator for settings Class
-            objGUI.AdjustRanges(Me, eRangeMeta.NDiscs, eRangeType.Def)
+            objGUI.AdjustRanges(Me, eRangeMeta.NDiscs, eRangeType.Default)
         Catch ex As Exception
             ThrowBLException(ex, "EntertainmentManager.frmSettings.numNDiscsDef_ValueChanged", True)
         Finally
@@ -210,7 +210,7 @@ Friend NotInheritable Class frmSettings
         Dim objGUI As GUIPopulator
         Try
             objGUI = New GUIPopulator(Me) ' Instantiate GUIPopulator for settings Class
-            objGUI.AdjustRanges(Me, eRangeMeta.NDiscs, eRangeType.Max)
+            objGUI.AdjustRanges(Me, eRangeMeta.NDiscs, eRangeType.Maximum)
         Catch ex As Exception
             ThrowBLException(ex, "EntertainmentManager.frmSettings.numNDiscsMax_ValueChanged", True)
         Finally
@@ -224,7 +224,7 @@ Friend NotInheritable Class frmSettings
         Dim objGUI As GUIPopulator
         Try
             objGUI = New GUIPopulator(Me) ' Instantiate GUIPopulator for settings Class
-            objGUI.AdjustRanges(Me, eRangeMeta.RelYr, eRangeType.Min)
+            objGUI.AdjustRanges(Me, eRangeMeta.ReleaseYear, eRangeType.Minimum)
         Catch ex As Exception
             ThrowBLException(ex, "EntertainmentManager.frmSettings.numRelYrMin_ValueChanged", True)
         Finally
@@ -236,7 +236,7 @@ Friend NotInheritable Class frmSettings
         Dim objGUI As GUIPopulator
         Try
             objGUI = New GUIPopulator(Me) ' Instantiate GUIPopulator for settings Class
-            objGUI.AdjustRanges(Me, eRangeMeta.RelYr, eRangeType.Def)
+            objGUI.AdjustRanges(Me, eRangeMeta.ReleaseYear, eRangeType.Default)
         Catch ex As Exception
             ThrowBLException(ex, "EntertainmentManager.frmSettings.numRelYrDef_ValueChanged", True)
         Finally
@@ -248,7 +248,7 @@ Friend NotInheritable Class frmSettings
         Dim objGUI As GUIPopulator
         Try
             objGUI = New GUIPopulator(Me) ' Instantiate GUIPopulator for settings Class
-            objGUI.AdjustRanges(Me, eRangeMeta.RelYr, eRangeType.Max)
+            objGUI.AdjustRanges(Me, eRangeMeta.ReleaseYear, eRangeType.Maximum)
         Catch ex As Exception
             ThrowBLException(ex, "EntertainmentManager.frmSettings.numRelYrMax_ValueChanged", True)
         Finally
@@ -262,7 +262,7 @@ Friend NotInheritable Class frmSettings
         Dim objGUI As GUIPopulator
         Try
             objGUI = New GUIPopulator(Me) ' Instantiate GUIPopulator for settings Class
-            objGUI.AdjustRanges(Me, eRangeMeta.Runtime, eRangeType.Min)
+            objGUI.AdjustRanges(Me, eRangeMeta.Runtime, eRangeType.Minimum)
         Catch ex As Exception
             ThrowBLException(ex, "EntertainmentManager.frmSettings.numRuntimeMin_ValueChanged", True)
         Finally
@@ -274,7 +274,7 @@ Friend NotInheritable Class frmSettings
         Dim objGUI As GUIPopulator
         Try
             objGUI = New GUIPopulator(Me) ' Instantiate GUIPopulator for settings Class
-            objGUI.AdjustRanges(Me, eRangeMeta.Runtime, eRangeType.Def)
+            objGUI.AdjustRanges(Me, eRangeMeta.Runtime, eRangeType.Default)
         Catch ex As Exception
             ThrowBLException(ex, "EntertainmentManager.frmSettings.numRuntimeDef_ValueChanged", True)
         Finally
@@ -286,7 +286,7 @@ Friend NotInheritable Class frmSettings
         Dim objGUI As GUIPopulator
         Try
             objGUI = New GUIPopulator(Me) ' Instantiate GUIPopulator for settings Class
-            objGUI.AdjustRanges(Me, eRangeMeta.Runtime, eRangeType.Max)
+            objGUI.AdjustRanges(Me, eRangeMeta.Runtime, eRangeType.Maximum)
         Catch ex As Exception
             ThrowBLException(ex, "EntertainmentManager.frmSettings.numRuntimeMax_ValueChanged", True)
         Finally
@@ -300,7 +300,7 @@ Friend NotInheritable Class frmSettings
         Dim objGUI As GUIPopulator
         Try
             objGUI = New GUIPopulator(Me) ' Instantiate GUIPopulator for settings Class
-            objGUI.AdjustRanges(Me, eRangeMeta.TVSeasons, eRangeType.Min)
+            objGUI.AdjustRanges(Me, eRangeMeta.TVSeason, eRangeType.Minimum)
         Catch ex As Exception
             ThrowBLException(ex, "EntertainmentManager.frmSettings.numTVSnsMin_ValueChanged", True)
         Finally
@@ -312,7 +312,7 @@ Friend NotInheritable Class frmSettings
         Dim objGUI As GUIPopulator
         Try
             objGUI = New GUIPopulator(Me) ' Instantiate GUIPopulator for settings Class
-            objGUI.AdjustRanges(Me, eRangeMeta.TVSeasons, eRangeType.Def)
+            objGUI.AdjustRanges(Me, eRangeMeta.TVSeason, eRangeType.Default)
         Catch ex As Exception
             ThrowBLException(ex, "EntertainmentManager.frmSettings.numTVSnsDef_ValueChanged", True)
         Finally
@@ -324,7 +324,7 @@ Friend NotInheritable Class frmSettings
         Dim objGUI As GUIPopulator
         Try
             objGUI = New GUIPopulator(Me) ' Instantiate GUIPopulator for settings Class
-            objGUI.AdjustRanges(Me, eRangeMeta.TVSeasons, eRangeType.Max)
+            objGUI.AdjustRanges(Me, eRangeMeta.TVSeason, eRangeType.Maximum)
         Catch ex As Exception
             ThrowBLException(ex, "EntertainmentManager.frmSettings.numTVSnsMax_ValueChanged", True)
         Finally
@@ -338,7 +338,7 @@ Friend NotInheritable Class frmSettings
         Dim objGUI As GUIPopulator
         Try
             objGUI = New GUIPopulator(Me) ' Instantiate GUIPopulator for settings Class
-            objGUI.AdjustRanges(Me, eRangeMeta.TVEpisodes, eRangeType.Min)
+            objGUI.AdjustRanges(Me, eRangeMeta.TVEpisode, eRangeType.Minimum)
         Catch ex As Exception
             ThrowBLException(ex, "EntertainmentManager.frmSettings.numTVEpsMin_ValueChanged", True)
         Finally
@@ -350,7 +350,7 @@ Friend NotInheritable Class frmSettings
         Dim objGUI As GUIPopulator
         Try
             objGUI = New GUIPopulator(Me) ' Instantiate GUIPopulator for settings Class
-            objGUI.AdjustRanges(Me, eRangeMeta.TVEpisodes, eRangeType.Def)
+            objGUI.AdjustRanges(Me, eRangeMeta.TVEpisode, eRangeType.Default)
         Catch ex As Exception
             ThrowBLException(ex, "EntertainmentManager.frmSettings.numTVEpsDef_ValueChanged", True)
         Finally
@@ -362,7 +362,7 @@ Friend NotInheritable Class frmSettings
         Dim objGUI As GUIPopulator
         Try
             objGUI = New GUIPopulator(Me) ' Instantiate GUIPopulator for settings Class
-            objGUI.AdjustRanges(Me, eRangeMeta.TVEpisodes, eRangeType.Max)
+            objGUI.AdjustRanges(Me, eRangeMeta.TVEpisode, eRangeType.Maximum)
         Catch ex As Exception
             ThrowBLException(ex, "EntertainmentManager.frmSettings.numTVEpsMax_ValueChanged", True)
         Finally

@@ -220,15 +220,15 @@ Public Class SLValidations
   End Function
 
   Private Function ValidateNewUserName(ByVal sUserName As String) As Boolean
-    Return ULMain.CheckValidCharacters(sUserName, ULMain.eCharacterType._101CharsAllowed)
+    Return ULMain.CheckValidCharacters(sUserName, ULMain.eCharacterType.AlphaOnly)
   End Function
 
   Private Function ValidateNewPassword(ByVal sPassword As String) As Boolean
     Return (sPassword.Length > 6 AndAlso _
-            ULMain.CheckValidCharacters(sPassword, ULMain.eCharacterType.LCaseCharsAllowed) AndAlso _
-            ULMain.CheckValidCharacters(sPassword, ULMain.eCharacterType.UCaseCharsAllowed) AndAlso _
-            ULMain.CheckValidCharacters(sPassword, ULMain.eCharacterType.NumeralCharsAllowed) AndAlso _
-            ULMain.CheckValidCharacters(sPassword, ULMain.eCharacterType.SymbolCharsAllowed))
+            ULMain.CheckValidCharacters(sPassword, ULMain.eCharacterType.LCaseAlpha) AndAlso _
+            ULMain.CheckValidCharacters(sPassword, ULMain.eCharacterType.UCaseAlpha) AndAlso _
+            ULMain.CheckValidCharacters(sPassword, ULMain.eCharacterType.Numeral) AndAlso _
+            ULMain.CheckValidCharacters(sPassword, ULMain.eCharacterType.SpChar))
   End Function
 
   Public Function ValidatePassword(ByVal sPassword As String) As Boolean

@@ -150,8 +150,8 @@ Public Class DLReader
 
             If InStr(oDLMain.sFieldsBinary, sCategory) > 0 And Not IsEmpty(sCategory) Then
                 sSQL = "SELECT DISTINCT CASE " & sCategory & _
-                                                    " WHEN '" & ConvertBoolToString(True, eBooleanStyle.TrueFalse) & "' THEN '" & ConvertBoolToString(True, eBooleanStyle.YesNo) & "'" & _
-                                                    " WHEN '" & ConvertBoolToString(False, eBooleanStyle.TrueFalse) & "' THEN '" & ConvertBoolToString(False, eBooleanStyle.YesNo) & "'" & _
+                                                    " WHEN '" & ConvertBoolToString(True, eBooleanStyle.BoolText) & "' THEN '" & ConvertBoolToString(True, eBooleanStyle.FullText) & "'" & _
+                                                    " WHEN '" & ConvertBoolToString(False, eBooleanStyle.BoolText) & "' THEN '" & ConvertBoolToString(False, eBooleanStyle.FullText) & "'" & _
                                                     " END AS " & sCategory & _
                                                     " FROM MuveeDetailsView WHERE Status<>'d' ORDER BY 1 DESC"
 

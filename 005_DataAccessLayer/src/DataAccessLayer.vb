@@ -287,7 +287,7 @@ Public Class DLMain
     Public Shared Function FetchDBViewName(ByVal iEntertainmentType As UniversalLayer.eEntertainmentType) As String
         Select Case iEntertainmentType
             Case UniversalLayer.eEntertainmentType.Muvee : Return "MuveeDetailsView"
-            Case UniversalLayer.eEntertainmentType.Series : Return "SeriesDetailsView"
+            Case UniversalLayer.eEntertainmentType.TVSeries : Return "SeriesDetailsView"
         End Select
     End Function
 
@@ -371,5 +371,9 @@ Public Class DLMain
 End Class
 
 Public Class DLPeople
+
+End Class
+
+Public Class DLEntertainment
 
 End Class

@@ -24,7 +24,7 @@ namespace UniversalLayer
     }
     public enum eEntertainmentType
     {
-        Muvees = 0,
+        Muvee = 0,
         TVSeries = 1,
         Games = 2,
         Softwares = 3
@@ -42,7 +42,8 @@ namespace UniversalLayer
         RunTime = 2,
         TVEpisode = 3,
         TVSeason = 4,
-        WatchlistCalendar = 5
+        WatchlistCalendar = 5,
+        Ratings = 6
     }
     public enum eRangeType
     {
@@ -245,10 +246,24 @@ namespace UniversalLayer
             // Returns true when the key is to be blocked.
             return e.Handled;
         }
+        /// <summary>
+        /// A single kind means at least one such character; the ...Only and AlphaNumeric kinds mean
+        /// nothing else.
+        /// </summary>
         public static bool CheckValidCharacters(string sTextToValidate, eCharacterType iCharacterType)
         {
-            Interaction.MsgBox("BLMain.CheckValidCharacters", MsgBoxStyle.OkOnly, "INCOMPLETE");
-            return true;
+            string sPattern = null;
+            switch (iCharacterType)
+            {
+                case eCharacterType.LCaseAlpha: sPattern = "[a-z]"; break;
+                case eCharacterType.UCaseAlpha: sPattern = "[A-Z]"; break;
+                case eCharacterType.Numeral: sPattern = "[0-9]"; break;
+                case eCharacterType.SpChar: sPattern = "[^A-Za-z0-9]"; break;
+                case eCharacterType.AlphaNumeric: sPattern = "^[A-Za-z0-9]+$"; break;
+                case eCharacterType.AlphaOnly: sPattern = "^[A-Za-z]+$"; break;
+                case eCharacterType.NumericOnly: sPattern = "^[0-9]+$"; break;
+            }
+            return sTextToValidate != null && System.Text.RegularExpressions.Regex.IsMatch(sTextToValidate, sPattern);
         }
         #endregion
     }
