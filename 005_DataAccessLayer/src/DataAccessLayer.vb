@@ -164,10 +164,6 @@ Public Class DLMain
                 sString = sString.Replace(sReplacements(iPointer, 0), sReplacements(iPointer, 1))
             Next
 
-            For Each arrReplacement In sReplacements
-                sString = sString.Replace(arrReplacement(0), arrReplacement(1))
-            Next
-
             ' Delimiters at either end are trimmed first so Split does not produce empty first or
             ' last items.
             asAll = sString.Trim(cDelimiter).Split(cDelimiter)
@@ -244,9 +240,9 @@ Public Class DLMain
                 ' The same IIf rule applies here: the extension setting is read even when an
                 ' extension was passed in.
                 sPosterExtension = CStr(IIf(Not IsEmpty(sPosterExtension), sPosterExtension, DLSettings.FetchOneSetting(dtSettingsMain, "Poster", "Extension", "")))
-                ' A trailing backslash on the directory is dropped so the path never gets a double
-                ' separator. Example: "C:\Posters\", "abc" and "jpg" give "C:\Posters\abc.jpg".
-                sPosterPath = sPosterDirectory.TrimEnd("\"c) + "\" + sPosterName + "." + sPosterExtension
+                ' The directory and the name are joined with the system's separator. Example:
+                ' "C:\Posters\", "abc" and "jpg" give "C:\Posters\abc.jpg".
+                sPosterPath = System.IO.Path.Combine(sPosterDirectory, sPosterName + "." + sPosterExtension)
             End If
 
             ' An empty name or a file that is not on disk both fall back to the default poster for

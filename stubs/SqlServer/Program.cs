@@ -42,8 +42,7 @@ static class Program
         foreach (string sBatch in Regex.Split(sScript, @"^\s*GO\s*$", RegexOptions.Multiline | RegexOptions.IgnoreCase))
         {
             if (sBatch.Trim().Length == 0) continue;
-            string sSQL = Regex.Replace(Regex.Replace(sBatch, "--[^\n]*", ""), @"\bint\s+IDENTITY\s*\(\s*\d+\s*,\s*\d+\s*\)\s+PRIMARY\s+KEY", "INTEGER PRIMARY KEY AUTOINCREMENT", RegexOptions.IgnoreCase);
-            sSQL = Regex.Replace(sSQL, @"\bnvarchar\s*\(\s*(\d+|max)\s*\)", "NVARCHAR COLLATE NOCASE", RegexOptions.IgnoreCase);
+            string sSQL = Regex.Replace(sBatch, "--[^\n]*", "");
             foreach (string sStatement in SplitStatements(Translate(sSQL)))
                 using (var cmd = new SqliteCommand(sStatement, con)) cmd.ExecuteNonQuery();
             // SQL Server keeps dates as dates whatever text they were given in; here they are
@@ -62,6 +61,9 @@ static class Program
 
     static string Translate(string sSQL)
     {
+        // Text compares without regard to case, as SQL Server's default collation does.
+        sSQL = Regex.Replace(sSQL, @"\bint\s+IDENTITY\s*\(\s*\d+\s*,\s*\d+\s*\)\s+PRIMARY\s+KEY", "INTEGER PRIMARY KEY AUTOINCREMENT", RegexOptions.IgnoreCase);
+        sSQL = Regex.Replace(sSQL, @"\bnvarchar\s*\(\s*(\d+|max)\s*\)", "NVARCHAR COLLATE NOCASE", RegexOptions.IgnoreCase);
         sSQL = Regex.Replace(sSQL, @"\bCONVERT\s*\(\s*n?varchar\s*(\(\s*\d+\s*\))?\s*,", "TSQL_CONVERT(", RegexOptions.IgnoreCase);
         sSQL = Regex.Replace(sSQL, @"\b(current_timestamp|GETDATE\s*\(\s*\))", "datetime('now','localtime')", RegexOptions.IgnoreCase);
         sSQL = Regex.Replace(sSQL, @"\bIDENT_CURRENT\s*\(\s*'([^']*)'\s*\)", "(SELECT seq FROM sqlite_sequence WHERE name = '$1')", RegexOptions.IgnoreCase);
