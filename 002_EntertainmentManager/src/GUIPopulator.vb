@@ -361,11 +361,24 @@ Friend NotInheritable Class GUIPopulator
     End Sub
 
     Private Sub FetchComboData(ByRef dtComboData As DataTable, ByVal eModule As eModules, ByVal sSelectedCategory As String, ByVal sSelectedKeyword As String)
+        Dim oDLReader As DataAccessLayer.DLReader
         Try
+            oDLReader = New DataAccessLayer.DLReader("GUIPopulator")
             Select Case eModule
+                Case eModules.Director : oDLReader.FetchPeople(dtComboData)
+                Case eModules.SeriesParent : oDLReader.FetchSeriesParent(dtComboData)
+                Case eModules.Keyword : oDLReader.FetchKeyword(dtComboData, sSelectedCategory, sSelectedKeyword)
+                Case eModules.Volume : oDLReader.FetchVolumes(dtComboData)
+                Case eModules.Collection : oDLReader.FetchCollections(dtComboData)
+                Case eModules.Condition : oDLReader.FetchConditions(dtComboData)
+                Case eModules.Medium : oDLReader.FetchMedia(dtComboData)
+                Case eModules.Region : oDLReader.FetchDvdRegions(dtComboData)
+                Case eModules.Layer : oDLReader.FetchDvdLayers(dtComboData)
+                Case eModules.Colour : oDLReader.FetchColours(dtComboData)
+                Case eModules.VCodec : oDLReader.FetchVCodecs(dtComboData)
             End Select
-            dtComboData = Nothing
         Finally
+            oDLReader = Nothing
         End Try
     End Sub
 
@@ -384,11 +397,20 @@ Friend NotInheritable Class GUIPopulator
                         FetchComboData(dtComboBox, eModules.Director, "", "")
                         cmbComboBox.DropDownStyle = ComboBoxStyle.DropDown
                     Case eModules.Comparator
+                        With New DataAccessLayer.DLMain
+                            Select Case True
+                                Case ULMain.InArray(.sFieldsStringMax, sCategory) : cmbComboBox.Items.AddRange(.arrComparatorsStringMax)
+                                Case ULMain.InArray(.sFieldsNumeric, sCategory) : cmbComboBox.Items.AddRange(.arrComparatorsMath)
+                                Case ULMain.InArray(.sFieldsBinary, sCategory) : cmbComboBox.Items.AddRange(.arrBinaryComparators)
+                                Case Else : cmbComboBox.Items.AddRange(.arrComparatorsString)
+                            End Select
+                        End With
                         .Sorted = False
                         .SelectedIndex = 0
 
                     Case eModules.Category
                         sComparator = myFormEntMgr.srchComparator.Text
+                        .Items.AddRange((New DataAccessLayer.DLMain).sFieldsAll.Split(","c))
                         .Sorted = False
                         .SelectedIndex = 0
                     Case Else
