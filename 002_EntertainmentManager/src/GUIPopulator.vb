@@ -269,7 +269,7 @@ Friend NotInheritable Class GUIPopulator
                     .lblAltTitle.Text = ""
                     .lblRatingIMDb.Text = ""
                     .lblRatingCustom.Text = ""
-                    .picSeenUnseen.ImageLocation = Application.StartupPath & "\img\unseen.png"
+                    .picSeenUnseen.ImageLocation = IO.Path.Combine(Application.StartupPath, "img", "unseen.png")
                     .txtNumber.Text = ""
                     .txtReleaseYear.Text = ""
                     .txtRuntime.Text = ""
@@ -296,6 +296,37 @@ Friend NotInheritable Class GUIPopulator
                     FillPreviewWatchlist(myFormMain, "0000", "", "")
                 Else
                     myFormMain.tooltipMain.Active = True
+                    Dim dr As DataRow = .dtSearch.Select("PKey = " & CInt(sEntertainmentMainPKey))(0)
+                    .txtPreviewPKey.Text = dr("PKey").ToString
+                    .txtTitle.Text = dr("Title").ToString
+                    .lblAltTitle.Text = dr("AlternateTitle").ToString
+                    .lblRatingIMDb.Text = dr("Rating").ToString
+                    .lblRatingCustom.Text = dr("MyRating").ToString
+                    .picSeenUnseen.ImageLocation = IO.Path.Combine(Application.StartupPath, "img", IIf(ULConverter.ConvertStringToBool(dr("Seen").ToString), "seen.png", "unseen.png").ToString)
+                    .picPosterPreview.ImageLocation = DataAccessLayer.DLMain.CreatePosterPath(frmEntertainmentMgr.dtSettingsMain, dr("Poster").ToString, dr("PosterLocation").ToString, DataAccessLayer.DLMain.ePosterParent.Preview)
+                    .txtNumber.Text = dr("SerialNo").ToString
+                    .txtReleaseYear.Text = dr("Year").ToString
+                    .txtRuntime.Text = dr("RunTime").ToString
+                    .txtDirector.Text = dr("Director").ToString
+                    .txtGenre.Text = dr("Genre").ToString
+                    .txtStudio.Text = dr("Studio").ToString
+                    .txtCountry.Text = dr("Country").ToString
+                    .txtClassification.Text = dr("Classification").ToString
+                    .txtColour.Text = dr("Colour").ToString
+                    .txtDvdRegion.Text = dr("Region").ToString
+                    .txtDvdLayer.Text = dr("Layer").ToString
+                    .txtMedium.Text = dr("Medium").ToString
+                    .txtVCodec.Text = dr("VCodec").ToString
+                    .txtCondition.Text = dr("Condition").ToString
+                    .lblVolume.Text = dr("Volume").ToString
+                    .lblCollection.Text = dr("Collection").ToString
+                    .txtPlot.Text = dr("Plot").ToString
+                    .txtCast.Text = dr("Cast").ToString
+                    .txtNotes.Text = dr("Notes").ToString
+                    .lnkIMDb.Text = dr("IMDbLink").ToString
+                    .lnkOfficial.Text = dr("OfficialSite").ToString
+                    .lnkWiki.Text = dr("WikipediaLink").ToString
+                    .lnkTrailer.Text = dr("IMDbTrailerLink").ToString
                     FillPreviewWatchlist(myFormMain, sEntertainmentMainPKey)
                 End If
                 myFormMain.btnVolume.Enabled = ULMain.IsEmpty(.lblVolume.Text).Equals(False)
@@ -312,6 +343,7 @@ Friend NotInheritable Class GUIPopulator
             With myFormMain
                 .gridWatchlist.DataSource = Nothing
                 .gridWatchlist.Rows.Clear()
+                .sWatchlistSQL = (New DataAccessLayer.DLReader("GUIPopulator")).FetchWatchlist(dtFill, sEntertainmentMainPKey, sCondition, sSort)
                 .gridWatchlist.DataSource = dtFill
                 .gridWatchlist.SelectionMode = DataGridViewSelectionMode.FullRowSelect
                 .gridWatchlist.MultiSelect = False
@@ -418,13 +450,16 @@ Friend NotInheritable Class GUIPopulator
                         FetchComboData(dtComboBox, eModule, sCategory, sKeyword)
                         FetchComboData(dtComboBox, eModule, sCategory, sKeyword)
 
-                        .DataSource = dtComboBox
+                        ' The members are set before the data source, so the first selection already
+                        ' shows (and searches with) the display text.
                         If eModule = eModules.SeriesParent Then
                             .DisplayMember = "SeriesTitle"
                             .ValueMember = "PKey"
+                            .DataSource = dtComboBox
                         Else
                             .DisplayMember = IIf(eModule > eModules.Keyword, eModule, sCategory).ToString
                             .ValueMember = IIf(bIsValueMemberSame, IIf(eModule > eModules.Keyword, eModule, sCategory).ToString, "PKey").ToString
+                            .DataSource = dtComboBox
                             Select Case True        '===Set first value of Combobox as selected if it contains values
                                 Case .Items.Count > 0 And Not eModule = eModules.Keyword
                                     .SelectedIndex = 0
@@ -469,6 +504,7 @@ Friend NotInheritable Class GUIPopulator
             sSQL = "SELECT DISTINCT " & sCategory & " FROM " & sDataView & " WHERE " & _
              sCondition & " ORDER BY " & sCategory & " ASC"
 
+            Call New DataAccessLayer.DLReader("GUIPopulator").ExecuteSQL(sSQL, dtFillFromView, "Suggestions")
             With myFormMain
                 .lstSuggestions.DataSource = dtFillFromView
                 .lstSuggestions.ValueMember = sCategory
@@ -629,13 +665,14 @@ Friend NotInheritable Class GUIPopulator
                             sSelectSQL = "SELECT *"
                     End Select
 
-                    sSearchSQL = "FROM (" & vbNewLine & "	SELECT DISTINCT * FROM (" & vbNewLine & "		SELECT WatchlistDetailsView.*" & vbNewLine & _
+                    sSearchSQL = "FROM (" & vbNewLine & "	SELECT DISTINCT A.* FROM (" & vbNewLine & "		SELECT WatchlistDetailsView.*" & vbNewLine & _
                      "		FROM WatchlistDetailsView " & vbNewLine & "		INNER JOIN JunctionEntityVolume ON WatchlistDetailsView.PKey = JunctionEntityVolume.EntertainmentPKey" & vbNewLine & _
                      "		INNER JOIN Volume ON JunctionEntityVolume.VolumePKey = Volume.PKey" & vbNewLine & "		WHERE Volume.Title = " & QuoteSQLText(sSearchVolume) & vbNewLine & "	) AS A" & vbNewLine & _
                      "		INNER JOIN JunctionEntityCollection ON A.PKey = JunctionEntityCollection.EntertainmentPKey" & vbNewLine & "		INNER JOIN Collection ON JunctionEntityCollection.CollectionPKey = Collection.PKey" & _
-                     "			AND Collection.Title LIKE " & QuoteSQLText(sSearchCollection) & " WHERE " & sCondition & ") AS X" & vbNewLine
+                     "			AND Collection.Title LIKE " & QuoteSQLText(sSearchCollection) & ") AS X WHERE " & sCondition & vbNewLine
 
                     .sSearchSQL = sSelectSQL & " " & sSearchSQL
+                    Call New DataAccessLayer.DLReader("GUIPopulator").ExecuteSQL(.sSearchSQL, .dtSearch, "Search")
                     .statusCount.Text = "Showing " & myFormMain.dtSearch.Rows.Count & " results.."
                     InitializeGridSearch(myFormMain)
                     FillGridSearch(myFormMain)

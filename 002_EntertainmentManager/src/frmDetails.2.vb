@@ -83,9 +83,9 @@ Partial Friend NotInheritable Class frmDetails
 
         ' change the icon based on radio button
         If bSeen Then
-            Me.picEye.ImageLocation = Application.StartupPath & "\img\seen.png"
+            Me.picEye.ImageLocation = IO.Path.Combine(Application.StartupPath, "img", "seen.png")
         Else
-            Me.picEye.ImageLocation = Application.StartupPath & "\img\unseen.png"
+            Me.picEye.ImageLocation = IO.Path.Combine(Application.StartupPath, "img", "unseen.png")
         End If
 
         ' alter bSeen

@@ -20,7 +20,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
     ''' Shows the preview poster enlarged in a modal frmPoster. The shared disposer runs in Finally
     ''' even if the dialog fails.
     ''' </summary>
-    Private Sub picPosterPreview_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub picPosterPreview_Click(ByVal sender As Object, ByVal e As EventArgs) Handles picPosterPreview.Click
         Dim frmPoster_D As frmPoster
         Try
             frmPoster_D = New frmPoster
@@ -227,7 +227,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
     End Sub
 
     Private Sub mnuSearchSelected_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuSearchSelected.Click
-
+        Call New GUIPopulator(Me).SearchSelected(Me)
     End Sub
 
     Private Sub mnuImportIMDbWatchlist_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuImportIMDbWatchlist.Click
@@ -340,7 +340,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
         End Try
     End Sub
 
-    Private Sub mnuAllowSearch_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub mnuAllowSearch_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuAllowSearch.Click
         Try
             ' The whole search strip is enabled or disabled together with the menu check.
             mnuStripSearch.Enabled = mnuAllowSearch.Checked
@@ -485,7 +485,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
             ' Image names carry a two-digit rating: "7" gives Rate07.png, "10" gives Rate10.png
             ' and "0" gives Rate00.png. sQuery is Nothing here, and & treats it as an empty
             ' string. A missing file makes the PictureBox show its ErrorImage rather than throw.
-            picRatingIMDb.ImageLocation = Application.StartupPath & "\img\Rate" & sQuery & sRate & ".png"
+            picRatingIMDb.ImageLocation = IO.Path.Combine(Application.StartupPath, "img", "Rate" & sQuery & sRate & ".png")
 
         Catch ex As Exception
             BLException.ThrowBLException(ex, "EntertainmentManager.frmEntertainmentMgr.lblRatingIMDb_TextChanged", True)
@@ -507,7 +507,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
 
             ' This follows the same naming as the IMDb image: "3" loads Rate03.png, and empty or
             ' non-numeric text loads Rate00.png.
-            picRatingCustom.ImageLocation = Application.StartupPath & "\img\Rate" & sQuery & sRate & ".png"
+            picRatingCustom.ImageLocation = IO.Path.Combine(Application.StartupPath, "img", "Rate" & sQuery & sRate & ".png")
 
         Catch ex As Exception
             BLException.ThrowBLException(ex, "EntertainmentManager.frmEntertainmentMgr.lblRatingCustom_TextChanged", True)
@@ -521,7 +521,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
 
     End Sub
 
-    Private Sub srchCategory_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub srchCategory_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles srchCategory.SelectedIndexChanged
         Dim GUI As GUIPopulator
         Try
             GUI = New GUIPopulator(Me)
@@ -544,7 +544,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
 
     End Sub
 
-    Private Sub srchComparator_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub srchComparator_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles srchComparator.SelectedIndexChanged
         Dim GUI As GUIPopulator
         Try
             GUI = New GUIPopulator(Me)

@@ -22,7 +22,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
         End Try
     End Sub
 
-    Private Sub srchCollection_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub srchCollection_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles srchCollection.SelectedIndexChanged
         Dim gp As GUIPopulator
         Try
             gp = New GUIPopulator(Me)
@@ -34,7 +34,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
         End Try
     End Sub
 
-    Private Sub srchVolume_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub srchVolume_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles srchVolume.SelectedIndexChanged
         Dim gp As GUIPopulator
         Try
             gp = New GUIPopulator(Me)
@@ -74,7 +74,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
     ''' The link target is the label's visible text, opened by the shell with its default handler.
     ''' Empty or malformed text throws, and the Catch reports it.
     ''' </summary>
-    Private Sub lnkIMDb_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub lnkIMDb_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkIMDb.LinkClicked
         Try
             Process.Start(lnkIMDb.Text)
         Catch ex As Exception
@@ -82,21 +82,21 @@ Partial Public NotInheritable Class frmEntertainmentMgr
         End Try
     End Sub
 
-    Private Sub lnkOfficial_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub lnkOfficial_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkOfficial.LinkClicked
         Try
             Process.Start(lnkOfficial.Text)
         Catch ex As Exception
             BLException.ThrowBLException(ex, "EntertainmentManager.frmEntertainmentMgr.lnkOfficial_LinkClicked", True)
         End Try
     End Sub
-    Private Sub lnkWiki_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub lnkWiki_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkWiki.LinkClicked
         Try
             Process.Start(lnkWiki.Text)
         Catch ex As Exception
             BLException.ThrowBLException(ex, "EntertainmentManager.frmEntertainmentMgr.lnkWiki_LinkClicked", True)
         End Try
     End Sub
-    Private Sub lnkTrailer_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub lnkTrailer_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkTrailer.LinkClicked
         Try
             Process.Start(lnkTrailer.Text)
         Catch ex As Exception
@@ -111,11 +111,11 @@ Partial Public NotInheritable Class frmEntertainmentMgr
     ''' <summary>
     ''' A double-click behaves exactly like the Update menu item.
     ''' </summary>
-    Private Sub grdMuvee_CellMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub grdMuvee_CellMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles grdMuvee.CellMouseDoubleClick
         mnuUpdate_Click(sender, e)
     End Sub
 
-    Private Sub grdMuvee_CellMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub grdMuvee_CellMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles grdMuvee.CellMouseDown
         ' Ctrl with the left button held opens the selected title for update instead of opening a
         ' link or changing the context menu.
         If Control.ModifierKeys = Keys.Control And Control.MouseButtons = Windows.Forms.MouseButtons.Left Then
@@ -152,7 +152,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
         End If
     End Sub
 
-    Private Sub grdMuvee_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub grdMuvee_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdMuvee.SelectionChanged
         Dim gp As GUIPopulator
         Dim sKey As String
         Try
@@ -199,7 +199,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
     ''' The context-menu items delegate to their main-menu or button counterparts so both paths
     ''' share one implementation.
     ''' </summary>
-    Private Sub cmnuNew_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmnuNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuNew.Click
         mnuNew_Click(sender, e)
     End Sub
 
@@ -257,7 +257,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
     ''' <summary>
     ''' Filters the list to the volume of the title shown in the preview pane.
     ''' </summary>
-    Private Sub btnVolume_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnVolume_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnVolume.Click
         Try
             ' Clearing the keyword fires a search through TextChanged if the box was not already
             ' empty.
@@ -275,7 +275,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
     ''' <summary>
     ''' Filters the list to the collection of the title shown in the preview pane.
     ''' </summary>
-    Private Sub btnCollection_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnCollection_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCollection.Click
         Try
             srchKeyword.Text = ""
             srchKeyword.Text = ""
@@ -341,7 +341,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
         End Try
     End Sub
 
-    Private Sub btnSearchMuvee_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnSearchMuvee_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearchMuvee.Click
         Dim gp As GUIPopulator
         Try
             gp = New GUIPopulator(Me)

@@ -38,7 +38,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
 #End Region
 
 #Region "Export to Microsoft Excel"
-    Private Sub mnuExpMSExcel_Click(sender As Object, e As EventArgs)
+    Private Sub mnuExpMSExcel_Click(sender As Object, e As EventArgs) Handles mnuExpMSExcel.Click
         Dim sfExportPath As New SaveFileDialog
 
         ''Create a saveFileDialog
