@@ -855,12 +855,14 @@ Friend NotInheritable Class GUIPopulator
         Try
             With myFormLogin
                 .Height = 223 : .Width = 436
+                .iAnimationDuration = 500 : .iTickTransitions = 50
                 .pnlLogin.Enabled = True
                 .txtPassword.PasswordChar = "•"c
                 .StartPosition = FormStartPosition.CenterScreen
                 .AcceptButton = .btnOK
                 .CancelButton = .btnCancel
 
+                ULDataHandler.CopyDataTable(New DataAccessLayer.DLSettings(Nothing).FetchAllSettings(), dtFillCombo, "Meta = 'SecurityQuestions'", "Value", "SecurityQuestions", True, "Sort ASC")
                 .cmbNewSecQues.DataSource = dtFillCombo
                 .cmbNewSecQues.DisplayMember = "Value"
                 .cmbNewSecQues.ValueMember = "Value"

@@ -130,7 +130,7 @@ Public Class SLValidations
       oDLMain = New DLMain()
       oDLReader = New DLReader("BLMain")
       oSLMain = New SLMain()
-      oDLReader.ExecuteSQL("SELECT PKey FROM UserDetailsView WHERE UserName = '" & ULConverter.CleanSQL(sUserName) & "'", dtPasswordRetrieval, "PasswordRetrieval")
+      oDLReader.ExecuteSQL("SELECT PKey, SecQues, SecAns FROM UserDetailsView WHERE UserName = '" & ULConverter.CleanSQL(sUserName) & "'", dtPasswordRetrieval, "PasswordRetrieval")
       iResultCtr = dtPasswordRetrieval.Rows.Count
       Select Case iResultCtr
         Case Is = 0
@@ -178,7 +178,7 @@ Public Class SLValidations
           sMessage = "Multiple records found for the same User Name!!"
         Case Is = 1
           sDefaultPassword = CStr(DLSettings.FetchOneSetting(dtSettingsMain, "UserMgmt", "DefaultPassword", ""))
-          iResult = oDLWriter.ResetUser(sDefaultPassword, dtPasswordRetrieval)
+          iResult = oDLWriter.ResetUser(New SLMain().Encryptor(sDefaultPassword), dtPasswordRetrieval)
           sMessage = "Your password has been reset (without the quotes) and the same has also been copied to your clipboard..:" & vbNewLine & "'" & sDefaultPassword & "'" & _
                       CStr(IIf(False, vbNewLine & vbNewLine & iResult.ToString & "row(s) updated.", ""))
           MsgBox(sMessage, MsgBoxStyle.Information, "Password Reset successful..")
@@ -205,7 +205,7 @@ Public Class SLValidations
     Try
       If (ValidateNewUser(sUserName, sPassword, sSecQues, sSecAns)) Then
         oDLWriter = New DLWriter("BLMain")
-        oDLWriter.RegisterUser(sUserName, sPassword, sSecQues, sSecAns)
+        oDLWriter.RegisterUser(sUserName, New SLMain().Encryptor(sPassword), sSecQues, sSecAns)
         Return True
       End If
       Return False
@@ -236,8 +236,7 @@ Public Class SLValidations
   End Function
 
   Private Function ValidateNewSecAns(ByVal sSecAns As String) As Boolean
-    MsgBox("BLMain.ValidateNewSecAns", MsgBoxStyle.OkOnly, "TBD")
-    Return True
+    Return Not ULMain.IsEmpty(sSecAns)
   End Function
 
   Public Function EvaluateLoginConditions(ByVal bAddtnTrueCond As Boolean, ByVal sUserName As String, ByVal sPassword As String) As Boolean

@@ -265,8 +265,13 @@ Public Class DLWriter
 
     Public Function ResetUser(ByVal sDefaultPswd As String, ByVal dtPasswordRetrieval As DataTable) As Integer
         Dim iTestRowLimit As Integer
+        Dim cmd As SqlClient.SqlCommand
 
         Try
+            cmd = New SqlClient.SqlCommand("UPDATE UserMain SET UserPassword = @UserPassword WHERE PKey = @PKey", Me.con)
+            cmd.Parameters.AddWithValue("@UserPassword", sDefaultPswd)
+            cmd.Parameters.AddWithValue("@PKey", CInt(dtPasswordRetrieval.Rows(0)("PKey")))
+            iTestRowLimit = cmd.ExecuteNonQuery()
             Return iTestRowLimit
         Finally
             iTestRowLimit = Nothing
@@ -317,8 +322,16 @@ Public Class DLWriter
 
     Public Sub RegisterUser(ByVal sUserName As String, ByVal sPassword As String, ByVal sSecQues As String, ByVal sSecAns As String)
         Dim sSQN As String
+        Dim cmd As SqlClient.SqlCommand
         Try
-            ExecuteTransactSQL(sSQN, eTransactSQL.Insert)
+            sSQN = "INSERT INTO UserMain (UserName, UserPassword, SecQues, SecAns, ApprovalState) VALUES (@UserName, @UserPassword, @SecQues, @SecAns, @ApprovalState)"
+            cmd = New SqlClient.SqlCommand(sSQN, Me.con)
+            cmd.Parameters.AddWithValue("@UserName", sUserName)
+            cmd.Parameters.AddWithValue("@UserPassword", sPassword)
+            cmd.Parameters.AddWithValue("@SecQues", sSecQues)
+            cmd.Parameters.AddWithValue("@SecAns", sSecAns)
+            cmd.Parameters.AddWithValue("@ApprovalState", eApprovalType.Pending.ToString)
+            cmd.ExecuteNonQuery()
         Finally
             sSQN = Nothing
         End Try

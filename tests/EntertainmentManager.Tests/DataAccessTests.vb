@@ -97,7 +97,7 @@ Public Class DataAccessTests
         Dim sPath As String = Path.GetTempFileName()
         File.WriteAllText(sPath, DLMain.sWatchlistColumns & vbLf & "tt0000001,7,7.5,10" & vbLf & "tt0000002,9,8.1,10" & vbLf)
         Dim lstShown As List(Of String) = DialogCloser.Run(Sub() Call New DLWriter("Tests").WatchlistUpdateToDB(sPath))
-        Assert.Contains("IMD Watchlist update", lstShown(0))
+        Assert.Contains("2 records updated successfully..", lstShown(0))
         Dim oReader As New DLReader("Tests")
         Assert.Equal(7.0, oReader.ExecuteSQL("SELECT CustomRating FROM EntertainmentMain WHERE IMDbCode = 'tt0000001'")("CustomRating"))
         Assert.Equal(9.0, oReader.ExecuteSQL("SELECT CustomRating FROM EntertainmentMain WHERE IMDbCode = 'tt0000002'")("CustomRating"))
