@@ -88,12 +88,23 @@ namespace BusinessLogicLayer
                 DisplayErrorMessage();
         }
 
+        /// <summary>
+        /// Shows the program's error viewer, made from its type name since this layer cannot
+        /// reference the program.
+        /// </summary>
         private static void DisplayErrorMessage()
         {
+            System.Windows.Forms.Form oViewer = null;
             try
-            { }
+            {
+                oViewer = (System.Windows.Forms.Form)Activator.CreateInstance(Type.GetType("EntertainmentManager.frmErrorViewer, EntertainmentManager", true), oException, sInitiatorMethod, sExceptionSource, sFileDetails);
+                oViewer.ShowDialog();
+            }
             finally
-            { }
+            {
+                if (oViewer != null) oViewer.Dispose();
+                oViewer = null;
+            }
         }
 
         private static void LogToDB()
@@ -116,19 +127,20 @@ namespace BusinessLogicLayer
             // Used only to build the dated folder and the log file name.
             var oFileLog = new VB.Logging.FileLogTraceListener();
             string sLogFileName, sPath;
-            string sAppPath = null;
+            string sAppPath = System.Windows.Forms.Application.StartupPath;
 
             System.Text.StringBuilder oSB;
-            DateTime dtLog = default;
+            DateTime dtLog = DateTime.Now;
             StreamWriter oStreamWriter;
 
             try
             {
                 //Set properties for file based logging of Application component
-                sPath = sAppPath + "\\Logs\\" + VB.Strings.Format(dtLog, "yyyy-MM-dd");
+                sPath = Path.Combine(sAppPath, "Logs", VB.Strings.Format(dtLog, "yyyy-MM-dd"));
 
                 sLogFileName = "ErrorLog_" + VB.Strings.Format(dtLog, "HHmmss");
                 oFileLog.Append = true;
+                oFileLog.Location = VB.Logging.LogFileLocation.Custom;
                 oFileLog.CustomLocation = sPath;
                 oFileLog.BaseFileName = sLogFileName;
 

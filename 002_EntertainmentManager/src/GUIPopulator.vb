@@ -201,6 +201,9 @@ Friend NotInheritable Class GUIPopulator
                 Dim dr As DataRow = drFilter(iCount)
                 sMeta = dr("ID").ToString
                 Select Case sMeta
+                    Case eRangeType.Minimum.ToString : numMin.Value = CDec(dr("Value"))
+                    Case eRangeType.Default.ToString : numDef.Value = CDec(dr("Value"))
+                    Case eRangeType.Maximum.ToString : numMax.Value = CDec(dr("Value"))
                 End Select
                 dr = Nothing
             Next
@@ -737,7 +740,7 @@ Friend NotInheritable Class GUIPopulator
         Try
             If Not ULMain.IsEmpty(sClipboardText) Then My.Computer.Clipboard.SetText(sClipboardText)
             Threading.Thread.Sleep(200)
-            Process.Start(Application.StartupPath & "\sqlformat.exe")
+            Process.Start(IO.Path.Combine(Application.StartupPath, "sqlformat.exe"))
             Return My.Computer.Clipboard.GetText()
         Finally
         End Try

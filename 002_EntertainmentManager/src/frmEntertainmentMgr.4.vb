@@ -254,7 +254,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
             ' sPath is still "" here, so the chosen file name is always taken.
             If IsEmpty(sPath) Then sPath = OFD.FileName
             If IsFileExists(sPath) Then
-
+                Call New DataAccessLayer.DLWriter("frmEntertainmentMgr").WatchlistUpdateToDB(sPath)
             End If
 
         Finally

@@ -452,6 +452,8 @@ Partial Public NotInheritable Class frmEntertainmentMgr
         Dim gp As GUIPopulator
         Try
             gp = New GUIPopulator(Me)
+            Call New DataAccessLayer.DLWriter("frmEntertainmentMgr").WatchlistAdd(txtPreviewPKey.Text)
+            gp.FillPreviewWatchlist(Me, txtPreviewPKey.Text)
         Catch ex As Exception
             BLException.ThrowBLException(ex, "EntertainmentManager.frmEntertainmentMgr.btnWatchlistAdd_Click", True)
         Finally
@@ -488,6 +490,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
                 x = Nothing
             End Try
             gp = New GUIPopulator(Me)
+            gp.FillPreviewWatchlist(Me, txtPreviewPKey.Text)
         Catch ex As Exception
             BLException.ThrowBLException(ex, "EntertainmentManager.frmEntertainmentMgr.btnWatchlistToday_Click", True)
         Finally
@@ -496,7 +499,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
     End Sub
 
     ''' <summary>
-    ''' Opens the watchlist dialog bound to a fresh table, with single full-row selection.
+    ''' Opens the watchlist dialog bound to the watchlist (WatchlistView), with single full-row selection.
     ''' </summary>
     Private Sub mnuViewWatchlist_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuViewWatchlist.Click
         Dim f As frmWatchlist
@@ -507,6 +510,8 @@ Partial Public NotInheritable Class frmEntertainmentMgr
             f = New frmWatchlist
             gp = New GUIPopulator(f)
             dt = New DataTable
+            sSQL = "SELECT * FROM WatchlistView ORDER BY DateAdded DESC"
+            Call New DataAccessLayer.DLReader("frmEntertainmentMgr").ExecuteSQL(sSQL, dt, "Watchlist")
 
             ' The DataSource must be detached before Rows.Clear, because clearing the rows of a
             ' data-bound grid throws.

@@ -64,9 +64,10 @@ Partial Public NotInheritable Class frmEntertainmentMgr
         End With
         Dim sFilePath = sfExportPath.FileName
 
-        Me.Cursor = New Cursor(Me.GetType(), sApplicationPath & "\img\Hourglass.ani")
+        Me.Cursor = Cursors.WaitCursor
 
         Try
+            Call New DataAccessLayer.DLWriter("frmEntertainmentMgr").WriteXLS(sFilePath, dtSearch, iEntertainmentType)
         Finally
 
         End Try

@@ -274,8 +274,18 @@ Public Class DLMain
             sPosterDirectory = Nothing
         End Try
     End Function
+    ''' <summary>
+    ''' The column names on the first line and a line a row; a comma inside a value is written as
+    ''' "`_`", as DLReader.ReadCSV reads it back.
+    ''' </summary>
     Public Function ConvertToCSV(ByVal dtCSV As DataTable) As String
-
+        Dim sbCSV As New System.Text.StringBuilder
+        sbCSV.Append(String.Join(",", dtCSV.Columns.Cast(Of DataColumn).Select(Function(dcColumn) dcColumn.ColumnName)))
+        For Each drRow As DataRow In dtCSV.Rows
+            sbCSV.AppendLine()
+            sbCSV.Append(String.Join(",", drRow.ItemArray.Select(Function(oValue) oValue.ToString.Replace(",", "`_`"))))
+        Next
+        Return sbCSV.ToString
     End Function
     ''' <summary>
     ''' Any other entertainment type falls through and returns Nothing.
