@@ -153,6 +153,40 @@ Friend NotInheritable Class GUIPopulator
                     .txtNotes.Text = ""
                 ElseIf iActionMode = eActionModes.mEdit Then
                     '==== Populate field values from DB
+                    Dim con As SqlClient.SqlConnection = Nothing
+                    Dim dtRecord As New DataTable
+                    Call New DataAccessLayer.DLConnector().CreateConnection(con, "GUIPopulator", "")
+                    Dim daRecord As New SqlClient.SqlDataAdapter("SELECT * FROM WatchlistDetailsView WHERE PKey = @PKey", con)
+                    daRecord.SelectCommand.Parameters.AddWithValue("@PKey", CInt(.sMuveeDetailsPKey))
+                    daRecord.Fill(dtRecord)
+                    con.Close()
+                    Dim dr As DataRow = dtRecord.Rows(0)
+                    .txtTitle.Text = dr("Title").ToString
+                    .txtAltTitle.Text = dr("AlternateTitle").ToString
+                    If Not ULMain.IsEmpty(dr("Rating")) Then .mskRatingImdb.Text = CDbl(dr("Rating")).ToString("0.0")
+                    If Not ULMain.IsEmpty(dr("MyRating")) Then .sliderRatingCustom.Value = CInt(dr("MyRating"))
+                    .chkSeen.Checked = ULConverter.ConvertStringToBool(dr("Seen").ToString)
+                    If Not ULMain.IsEmpty(dr("SerialNo")) Then .numNumber.Value = CDec(dr("SerialNo"))
+                    If Not ULMain.IsEmpty(dr("Year")) Then .numReleaseYear.Value = CDec(dr("Year"))
+                    If Not ULMain.IsEmpty(dr("nDiscs")) Then .numNDiscs.Value = CDec(dr("nDiscs"))
+                    If Not ULMain.IsEmpty(dr("RunTime")) Then .numRuntime.Value = CDec(dr("RunTime"))
+                    .txtDirector.Text = dr("Director").ToString
+                    .txtCountry.Text = dr("Country").ToString
+                    .txtGenre.Text = dr("Genre").ToString
+                    .txtClassification.Text = dr("Classification").ToString
+                    .txtStudio.Text = dr("Studio").ToString
+                    .txtLinkOfficial.Text = dr("OfficialSite").ToString
+                    .txtLinkIMDb.Text = dr("IMDbLink").ToString
+                    .txtLinkWiki.Text = dr("WikipediaLink").ToString
+                    .txtLinkTrailer.Text = dr("IMDbTrailerLink").ToString
+                    For Each oLookup As Tuple(Of ComboBox, String) In {Tuple.Create(.cmbMedium, "MediumMainPKey"), Tuple.Create(.cmbCondition, "CondMainPKey"), Tuple.Create(.cmbDvdRegion, "RegionMainPKey"), _
+                                                                    Tuple.Create(.cmbDvdLayer, "LayerMainPKey"), Tuple.Create(.cmbVolume, "VolumeMainPKey"), Tuple.Create(.cmbCollection, "CollectionMainPKey"), _
+                                                                    Tuple.Create(.cmbColour, "ColourMainPKey"), Tuple.Create(.cmbVCodec, "VCodecMainPKey")}
+                        If ULMain.IsEmpty(dr(oLookup.Item2)) Then oLookup.Item1.SelectedIndex = -1 Else oLookup.Item1.SelectedValue = CInt(dr(oLookup.Item2))
+                    Next
+                    .txtPlot.Text = dr("Plot").ToString
+                    .txtCast.Text = dr("Cast").ToString
+                    .txtNotes.Text = dr("Notes").ToString
                 End If
             End With
         Finally

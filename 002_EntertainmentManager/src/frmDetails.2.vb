@@ -11,7 +11,7 @@ Partial Friend NotInheritable Class frmDetails
 
 #Region "Form Load / Unload"
 
-    Private Sub frmDetails_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmDetails_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim _c_GUI As GUIPopulator
 
@@ -217,7 +217,7 @@ Partial Friend NotInheritable Class frmDetails
         Me.Text = "Details: " & Me.txtTitle.Text
     End Sub
 
-    Private Sub chkCopyTitle_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkCopyTitle_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCopyTitle.CheckedChanged
         ' Both checking and unchecking copy the title, overwriting any alternative title already
         ' typed.
         Me.txtAltTitle.Text = Me.txtTitle.Text
@@ -233,25 +233,25 @@ Partial Friend NotInheritable Class frmDetails
 
         End Sub
 
-        Private Sub lnkOfficialSite_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Private Sub lnkOfficialSite_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkOfficial.LinkClicked
             ' The text is handed to the shell, which opens it with the default handler for its
             ' scheme.
             System.Diagnostics.Process.Start(Me.txtLinkOfficial.Text)
         End Sub
 
-        Private Sub lnkLINK_IMDBClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Private Sub lnkLINK_IMDBClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkIMDb.LinkClicked
             ' The text is handed to the shell, which opens it with the default handler for its
             ' scheme.
             System.Diagnostics.Process.Start(Me.txtLinkIMDb.Text)
         End Sub
 
-        Private Sub lnkLINK_WIKIClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Private Sub lnkLINK_WIKIClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkWiki.LinkClicked
             ' The text is handed to the shell, which opens it with the default handler for its
             ' scheme.
             System.Diagnostics.Process.Start(Me.txtLinkWiki.Text)
         End Sub
 
-        Private Sub lnkTrailer_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Private Sub lnkTrailer_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkTrailer.LinkClicked
             ' The text is handed to the shell, which opens it with the default handler for its
             ' scheme.
             System.Diagnostics.Process.Start(Me.txtLinkTrailer.Text)
@@ -293,27 +293,27 @@ Partial Friend NotInheritable Class frmDetails
             Me.txtGenre.Text = ""
         End Sub
 
-        Private Sub btnClearClassification_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearClassification_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearClassification.Click
             Me.txtClassification.Text = ""
         End Sub
 
-        Private Sub btnClearStudio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearStudio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearStudio.Click
             Me.txtStudio.Text = ""
         End Sub
 
-        Private Sub btnClearLinkOfficial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearLinkOfficial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearLinkOfficial.Click
             Me.txtLinkOfficial.Text = ""
         End Sub
 
-        Private Sub btnClearLinkIMDb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearLinkIMDb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearLinkIMDb.Click
             Me.txtLinkIMDb.Text = ""
         End Sub
 
-        Private Sub btnClearLinkWiki_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearLinkWiki_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearLinkWiki.Click
             Me.txtLinkWiki.Text = ""
         End Sub
 
-        Private Sub btnClearLinkTrailer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearLinkTrailer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearLinkTrailer.Click
             Me.txtLinkTrailer.Text = ""
         End Sub
 
@@ -355,7 +355,7 @@ Partial Friend NotInheritable Class frmDetails
 
         End Sub
 
-        Private Sub txtLinkWiki_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub txtLinkWiki_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLinkWiki.TextChanged
 
             Dim sValue As String = Me.txtLinkWiki.Text
 
@@ -372,7 +372,7 @@ Partial Friend NotInheritable Class frmDetails
 
         End Sub
 
-        Private Sub txtLinkTrailer_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub txtLinkTrailer_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLinkTrailer.TextChanged
 
             Dim sValue As String = Me.txtLinkTrailer.Text
 
@@ -392,36 +392,36 @@ Partial Friend NotInheritable Class frmDetails
 
 #Region "Technical"
 
-        Private Sub btnClearMedium_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearMedium_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearMedium.Click
             ' Setting SelectedIndex to -1 clears the choice but keeps the list items.
             Me.cmbMedium.SelectedIndex = -1
         End Sub
 
-        Private Sub btnClearCondition_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearCondition_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearCondition.Click
             Me.cmbCondition.SelectedIndex = -1
         End Sub
 
-        Private Sub btnClearDvdRegion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearDvdRegion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearDvdRegion.Click
             Me.cmbDvdRegion.SelectedIndex = -1
         End Sub
 
-        Private Sub btnClearDvdLayer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearDvdLayer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearDvdLayer.Click
             Me.cmbDvdLayer.SelectedIndex = -1
         End Sub
 
-        Private Sub btnClearVolume_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearVolume_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearVolume.Click
             Me.cmbVolume.SelectedIndex = -1
         End Sub
 
-        Private Sub btnClearCollection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearCollection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearCollection.Click
             Me.cmbCollection.SelectedIndex = -1
         End Sub
 
-        Private Sub btnClearColour_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearColour_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearColour.Click
             Me.cmbColour.SelectedIndex = -1
         End Sub
 
-        Private Sub btnClearVCodec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearVCodec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearVCodec.Click
             Me.cmbVCodec.SelectedIndex = -1
         End Sub
 
@@ -432,15 +432,15 @@ Partial Friend NotInheritable Class frmDetails
         End Sub
 
         ' text boxes
-        Private Sub btnClearPlot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearPlot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearPlot.Click
             Me.txtPlot.Text = ""
         End Sub
 
-        Private Sub btnClearCast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearCast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearCast.Click
             Me.txtCast.Text = ""
         End Sub
 
-        Private Sub btnClearNotes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub btnClearNotes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearNotes.Click
             Me.txtNotes.Text = ""
         End Sub
 
@@ -448,7 +448,7 @@ Partial Friend NotInheritable Class frmDetails
 
 #Region "TV Series / Season"
 
-        Private Sub radSeason_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub radSeason_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radSeason.CheckedChanged
             Me.lblInstruction.Text = "Enter details of TV Series"
             ' A whole series has no parent, season or episode, so these inputs are disabled.
             Me.cmbSeriesParent.Enabled = False
@@ -456,7 +456,7 @@ Partial Friend NotInheritable Class frmDetails
             Me.numEpisode.Enabled = False
         End Sub
 
-        Private Sub radEpisode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub radEpisode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radEpisode.CheckedChanged
             ' Carriage return and line feed put "(Episode)" on a second line of the label.
             Me.lblInstruction.Text = "Enter details of TV Series" & Chr(13) & Chr(10) & "(Episode)"
             ' Only an episode takes a parent series, season and episode number.

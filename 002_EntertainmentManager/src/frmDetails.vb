@@ -90,12 +90,12 @@ Partial Friend NotInheritable Class frmDetails
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
 
     ''' <summary>
-    ''' These are Nothing until assigned and are not WithEvents, so no Handles clause can bind to
-    ''' their events.
+    ''' The validator and the disposer are made with the form; they are not WithEvents, so no
+    ''' Handles clause can bind to their events.
     ''' </summary>
-    Private _BLRegex As BLRegex
+    Private _BLRegex As New BLRegex
     Private _BLException As BLException
-    Private _BLDisposer As BLDisposer
+    Private _BLDisposer As New BLDisposer(Me.Handle)
 
     ''' <summary>
     ''' Friend makes this settable from anywhere in the assembly. Changing its type or meaning

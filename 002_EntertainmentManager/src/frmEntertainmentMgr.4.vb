@@ -186,6 +186,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
                 PKey = grdMuvee.SelectedRows(0).Cells("colPKey").Value.ToString()
 
                 Try
+                    f = New frmDetails With {.iActionMode = eActionModes.mEdit, .sMuveeDetailsPKey = PKey, .iEntertainmentType = iEntertainmentType}
                     f.ShowDialog(Me)
                     f.Dispose()
                 Catch ex As Exception

@@ -293,7 +293,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
     Private Sub mnuNewMuvee_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuNewMuvee.Click
         Dim f As frmDetails
         Try
-            f = New frmDetails
+            f = New frmDetails With {.iEntertainmentType = eEntertainmentType.Muvee}
             ' ShowDialog does not dispose the form when it closes, so Dispose is called here once
             ' the dialog returns.
             f.ShowDialog(Me)
@@ -311,7 +311,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
     Private Sub mnuNewTVSeries_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuNewTVSeries.Click
         Dim f As frmDetails
         Try
-            f = New frmDetails
+            f = New frmDetails With {.iEntertainmentType = eEntertainmentType.TVSeries}
             f.ShowDialog(Me)
             f.Dispose()
         Catch ex As Exception

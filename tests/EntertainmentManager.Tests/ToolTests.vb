@@ -88,3 +88,50 @@ Public Class ToolTests
     End Sub
 
 End Class
+
+' J11 the details form for a new movie or series, its link boxes, and for the selected title.
+Public Class DetailsFormTests
+
+    <Fact>
+    Public Sub NewMovieAndSeriesForms()
+        DataAccessTests.AddTitle("Details Lookup", "Ida Jones", "Details Vol", "Details Col")
+        Dim f As New frmDetails With {.iEntertainmentType = eEntertainmentType.Muvee}
+        f.Show()
+        Assert.Equal({1900D, 2000D, 2100D}, {f.numReleaseYear.Minimum, f.numReleaseYear.Value, f.numReleaseYear.Maximum})
+        Assert.Equal({1D, 90D}, {f.numNDiscs.Value, f.numRuntime.Value})
+        Assert.Contains("Details Vol", f.cmbVolume.Items.Cast(Of DataRowView).Select(Function(r) r("Volume").ToString))
+        Assert.Equal(-1, f.cmbVolume.SelectedIndex)
+        Assert.False(f.pnlTVSeries.Enabled)
+        f.txtTitle.Text = "Brand New"
+        Assert.Equal("Details: Brand New", f.Text)
+        f.tabctrlDetails.SelectedTab = f.tabMuveeInfo
+        f.txtLinkIMDb.Text = "http://www.imdb.com/title/tt0000001/"
+        Assert.True(f.lnkIMDb.Visible AndAlso f.lnkIMDb.Enabled)
+        f.txtLinkWiki.Text = "not an address"
+        Assert.True(f.lnkWiki.Visible)
+        Assert.False(f.lnkWiki.Enabled)
+        f.btnClearLinkWiki.PerformClick()
+        Assert.False(f.lnkWiki.Visible)
+        f.btnDiscard.PerformClick()
+        Dim fSeries As New frmDetails With {.iEntertainmentType = eEntertainmentType.TVSeries}
+        fSeries.Show()
+        Assert.True(fSeries.pnlTVSeries.Enabled)
+        Assert.Equal("Enter details of TV Series", fSeries.lblInstruction.Text)
+        fSeries.Close()
+    End Sub
+
+    <Fact>
+    Public Sub EditFormShowsTheSelectedTitle()
+        Dim iPKey As Integer = DataAccessTests.AddTitle("Edited Title", "Kim Lee", "Edit Vol", "Edit Col", 1984)
+        Dim f As New frmDetails With {.iActionMode = eActionModes.mEdit, .sMuveeDetailsPKey = iPKey.ToString}
+        f.Show()
+        Assert.Equal("Edited Title", f.txtTitle.Text)
+        Assert.Equal("Kim Lee", f.txtDirector.Text)
+        Assert.Equal(1984D, f.numReleaseYear.Value)
+        Assert.Equal("7.5", f.mskRatingImdb.Text)
+        Assert.Equal("Edit Vol", f.cmbVolume.Text)
+        Assert.Equal("Plot of Edited Title", f.txtPlot.Text)
+        f.Close()
+    End Sub
+
+End Class
