@@ -337,7 +337,7 @@ Friend NotInheritable Class GUIPopulator
                     .txtPreviewPKey.Text = dr("PKey").ToString
                     .txtTitle.Text = dr("Title").ToString
                     .lblAltTitle.Text = dr("AlternateTitle").ToString
-                    .lblRatingIMDb.Text = dr("Rating").ToString
+                    .lblRatingIMDb.Text = CInt(Val(dr("Rating").ToString)).ToString
                     .lblRatingCustom.Text = dr("MyRating").ToString
                     .picSeenUnseen.ImageLocation = IO.Path.Combine(Application.StartupPath, "img", IIf(ULConverter.ConvertStringToBool(dr("Seen").ToString), "seen.png", "unseen.png").ToString)
                     .picPosterPreview.ImageLocation = DataAccessLayer.DLMain.CreatePosterPath(frmEntertainmentMgr.dtSettingsMain, dr("Poster").ToString, dr("PosterLocation").ToString, DataAccessLayer.DLMain.ePosterParent.Preview)
@@ -1011,6 +1011,7 @@ Friend NotInheritable Class GUIPopulator
                         Try
 
                             bPswdMismtch = .txtNewPassword.Text.Equals(.txtNewPasswordRetype.Text)
+                            Call New SecurityManagementLayer.SLValidations().EvaluateAccessReqConditions(bAddtnTrueCond, .txtNewUserName.Text, .txtNewPassword.Text, bPswdMismtch, .cmbNewSecQues.SelectedIndex, .txtNewSecAns.Text, bSecAns, dBandWdth)
                             .picNewPasswordMismatch.Visible = bPswdMismtch.Equals(False)
                             .picExistingUser.Visible = bSecAns
 
@@ -1026,6 +1027,7 @@ Friend NotInheritable Class GUIPopulator
                         dBandWdth = 0
                         Try
                             bPswdMismtch = .txtChngDefPswd.Text.Equals(.txtChngDefPswdRetype.Text)
+                            Call New SecurityManagementLayer.SLValidations().EvaluateDefaultPswdChangeConditions(bAddtnTrueCond, .txtChngDefPswd.Text, bPswdMismtch, dBandWdth)
                             .picChngDefPswdMismatch.Visible = bPswdMismtch.Equals(False)
                             .progChngDefPswdStrength.Value = .progChngDefPswdStrength.Minimum + dBandWdth * (.progChngDefPswdStrength.Maximum - .progChngDefPswdStrength.Minimum)
                             .Text = dBandWdth

@@ -12,7 +12,6 @@ Friend NotInheritable Class frmCalendar
         Me.FormBorderStyle = FormBorderStyle.FixedDialog
         Me.StartPosition = FormStartPosition.CenterParent
         calSelect.MaxSelectionCount = 1
-        calSelect.Dock = DockStyle.Fill
         Me.Controls.Add(calSelect)
         Me.ClientSize = calSelect.Size
     End Sub
