@@ -243,7 +243,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
 
             ' IIf evaluates both branches. sHistory and sFilter are only declared in this method,
             ' so the startup-path "\files" folder and "csv" defaults apply.
-            OFD.InitialDirectory = IIf(Not IsEmpty(sHistory), sHistory, Application.StartupPath & "\files").ToString
+            OFD.InitialDirectory = IIf(Not IsEmpty(sHistory), sHistory, IO.Path.Combine(Application.StartupPath, "files")).ToString
             OFD.DefaultExt = IIf(Not IsEmpty(sFilter), sFilter, "csv").ToString
             OFD.Filter = "Comma-separated value (*.csv)|*." & IIf(Not IsEmpty(sFilter), sFilter, "csv").ToString
             OFD.FileName = "WATCHLIST"

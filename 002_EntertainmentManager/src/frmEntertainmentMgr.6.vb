@@ -57,7 +57,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
             ' The default name is the entertainment type plus a time stamp to the second, so a
             ' save at 14:30:05 gives a name ending in _143005.
             .FileName = Me.iEntertainmentType.ToString & "_" & Format(Now, "yyyyMMdd_HHmmss")
-            .InitialDirectory = sApplicationPath & "\files"
+            .InitialDirectory = IO.Path.Combine(sApplicationPath, "files")
             ' The folder is created first so the dialog can open inside it.
             If Not UniversalLayer.ULMain.IsDirectoryExists(.InitialDirectory, False) Then Directory.CreateDirectory(.InitialDirectory)
             .ShowDialog(Me)
