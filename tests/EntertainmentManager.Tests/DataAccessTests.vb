@@ -95,7 +95,7 @@ Public Class DataAccessTests
         AddTitle("Rated Same", "Cy Dee", "Csv Volume", "Csv Collection", 2001, "tt0000001")
         AddTitle("Rated New", "Cy Dee", "Csv Volume", "Csv Collection", 2002, "tt0000002")
         Dim sPath As String = Path.GetTempFileName()
-        File.WriteAllText(sPath, DLMain.sWatchlistColumns & vbLf & "tt0000001,7,7.5,10" & vbLf & "tt0000002,9,8.1,10" & vbLf)
+        File.WriteAllText(sPath, DLMain.sWatchlistColumns & vbLf & "tt0000001,5,7.5,10" & vbLf & "tt0000002,9,8.1,10" & vbLf)
         Dim lstShown As List(Of String) = DialogCloser.Run(Sub() Call New DLWriter("Tests").WatchlistUpdateToDB(sPath))
         Assert.Contains("2 records updated successfully..", lstShown(0))
         Dim oReader As New DLReader("Tests")
