@@ -24,13 +24,11 @@ namespace BusinessLogicLayer
         public int iMinimumRelYr, iMaximumRelYr, iDefaultRelYr;
         public int iMinimumDiscs, iMaximumDiscs, iDefaultDiscs;
         public int iMinimumRunTime, iMaximumRunTime, iDefaultRunTime;
-        private eInitMode iInitMode;
 
         public BLMain(eInitMode iInitMode)
         {
             DataTable dtSettings = null;
             DataTable dtSettingsMain;
-            this.iInitMode = iInitMode;
             dtSettingsMain = new DLSettings(ref dtSettings).FetchAllSettings();
             iMinimumRelYr = FetchRange(dtSettingsMain, eRangeMeta.ReleaseYear, eRangeType.Minimum);
             iMaximumRelYr = FetchRange(dtSettingsMain, eRangeMeta.ReleaseYear, eRangeType.Maximum);

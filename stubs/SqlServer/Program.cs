@@ -151,7 +151,10 @@ static class Program
                     {
                         case 0x12: WritePrelogin(oOut); break;
                         case 0x10: WriteLogin(oOut); break;
-                        case 0x01: RunBatch(Encoding.Unicode.GetString(arrData, SkipHeaders(arrData), arrData.Length - SkipHeaders(arrData)), null, oOut, false); break;
+                        case 0x01:
+                            int iText = SkipHeaders(arrData);
+                            RunBatch(Encoding.Unicode.GetString(arrData, iText, arrData.Length - iText), null, oOut, false);
+                            break;
                         case 0x03: RunRpc(arrData, oOut); break;
                         case 0x06: WriteDone(oOut, 0xFD, 0x20, 0, 0); break;
                         default: WriteDone(oOut, 0xFD, 0, 0, 0); break;
@@ -457,14 +460,16 @@ static class Program
     {
         string sDeclared = "";
         try { sDeclared = oReader.GetDataTypeName(i).ToUpperInvariant(); } catch (Exception) { }
+        // An integer column goes back as bigint only when a value does not fit an int.
+        char iInteger = lstRows.Any(r => r[i] is long n && (n > int.MaxValue || n < int.MinValue)) ? 'l' : 'i';
         if (sDeclared.Contains("BIGINT")) return 'l';
-        if (sDeclared.Contains("INT")) return lstRows.Any(r => r[i] is long n && (n > int.MaxValue || n < int.MinValue)) ? 'l' : 'i';
+        if (sDeclared.Contains("INT")) return iInteger;
         if (sDeclared == "BIT") return 'b';
         if (sDeclared.Contains("FLOAT") || sDeclared.Contains("REAL") || sDeclared.Contains("DECIMAL") || sDeclared.Contains("NUMERIC")) return 'f';
         if (sDeclared.Contains("DATE")) return 'd';
         if (sDeclared.Contains("CHAR") || sDeclared.Contains("TEXT")) return 's';
         object oFirst = lstRows.Select(r => r[i]).FirstOrDefault(v => v != null);
-        if (oFirst is long) return lstRows.Any(r => r[i] is long n && (n > int.MaxValue || n < int.MinValue)) ? 'l' : 'i';
+        if (oFirst is long) return iInteger;
         if (oFirst is double) return 'f';
         return 's';
     }
