@@ -56,6 +56,7 @@ Friend NotInheritable Class GUIPopulator
                 FillComboBox(.srchVolume.ComboBox, eModules.Volume, True)
                 FillComboBox(.srchCollection.ComboBox, eModules.Collection, True)
                 InitializeGridSearch(myFormMain)
+                .srchKeyword.TextBox.MinimumSize = .srchKeyword.Size
                 .srchCategory.SelectedItem = "Title"
                 .srchComparator.SelectedItem = "as"
                 .calWatchlistToday.Left = 169

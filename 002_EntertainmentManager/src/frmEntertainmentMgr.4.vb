@@ -590,7 +590,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
             ' KeyPress fires before the typed character reaches Text. The key check and the
             ' suggestion display therefore both see the text without the new character.
             If True Then ULMain.IsKeyAllowed(e, eKeypressValidation.AlphaNumeric)
-            If True Then GUI.DisplaySuggestedResults(Me, IsReset)
+            If True Then GUI.DisplaySuggestedResults(Me, Not IsReset)
         Catch ex As Exception
             BLException.ThrowBLException(ex, "EntertainmentManager.frmEntertainmentMgr.srchKeyword_KeyPress", True)
         Finally

@@ -332,10 +332,10 @@ Partial Public NotInheritable Class frmEntertainmentMgr
 
     Private Sub lblDirector_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblDirector.Click
         Try
-            ' Setting the keyword fires srchKeyword_TextChanged and searches at once, before
-            ' Category changes to Director.
-            srchKeyword.Text = txtDirector.Text
+            ' Category changes to Director first, as that change clears the keyword; setting the
+            ' keyword then fires srchKeyword_TextChanged and searches for the director.
             srchCategory.Text = "Director"
+            srchKeyword.Text = txtDirector.Text
         Catch ex As Exception
             BLException.ThrowBLException(ex, "EntertainmentManager.frmEntertainmentMgr.lblDirector_Click", True)
         End Try

@@ -119,10 +119,15 @@ Public Class ProgramTests
         DataAccessTests.AddTitle("Suggested Two", "Fay Gee", "Suggest Vol", "Suggest Col")
         Dim f As frmEntertainmentMgr = NewMainForm()
         Call New GUIPopulator(f).InitializeFormMain(f)
+        f.Show()
         f.srchVolume.Text = "Suggest Vol"
         f.srchCollection.Text = "Suggest Col"
-        f.srchKeyword.Text = "Suggested"
-        Call New GUIPopulator(f).FillSuggestions(f, f.sCategory, f.sCondition)
+        f.srchKeyword.Text = "Suggeste"
+        ' A key typed into the box: KeyPress before the text holds it, KeyUp after.
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.srchKeyword.TextBox, {New KeyPressEventArgs("d"c)})
+        f.srchKeyword.Text &= "d"
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.srchKeyword.TextBox, {New KeyEventArgs(Keys.D)})
+        Assert.True(f.lstSuggestions.Visible)
         Dim dt As DataTable = CType(f.lstSuggestions.DataSource, DataTable)
         Assert.Equal({"Suggested One", "Suggested Two"}, dt.Rows.Cast(Of DataRow).Select(Function(r) r("Title").ToString).ToArray())
         Assert.Contains("SELECT DISTINCT Title", f.sSuggestionSQL)
@@ -131,6 +136,8 @@ Public Class ProgramTests
     <Fact>
     Public Sub SelectingATitleFillsThePreview()
         Dim iPKey As Integer = DataAccessTests.AddTitle("Previewed", "Gil Hart", "Preview Vol", "Preview Col", 1999, "tt0000099")
+        DataAccessTests.AddTitle("Previewed Too", "Gil Hart", "Preview Vol", "Preview Col")
+        DataAccessTests.AddTitle("Not Previewed", "Hal Gilt", "Preview Vol", "Preview Col")
         Call New DLWriter("Tests").WatchlistAdd(iPKey.ToString)
         Dim f As frmEntertainmentMgr = NewMainForm()
         Call New GUIPopulator(f).InitializeFormMain(f)
@@ -144,6 +151,9 @@ Public Class ProgramTests
         Assert.Equal("http://www.imdb.com/title/tt0000099", f.lnkIMDb.Text)
         Assert.Equal(1, f.gridWatchlist.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         Assert.False(f.btnWatchlistAdd.Enabled)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.lblDirector, {EventArgs.Empty})
+        Assert.Equal("Director", f.srchCategory.Text)
+        Assert.Equal({"Previewed", "Previewed Too"}, Titles(f))
         Call New GUIPopulator(f).FillPreview(f, Nothing)
         Assert.Equal("", f.txtTitle.Text)
     End Sub
