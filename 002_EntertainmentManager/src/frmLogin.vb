@@ -116,7 +116,7 @@ Friend NotInheritable Class frmLogin
             sApprovalType = dtTemp.Rows(0).Item("ApprovalState").ToString
             sApprovalComments = dtTemp.Rows(0).Item("Comments").ToString
             ' Both sides are upper-cased, so the stored approval state matches the eApprovalType
-            ' names regardless of case. For Pending, Requested and Denied users, only the approval
+            ' names regardless of case. For Pending, Revoked and Rejected users, only the approval
             ' message is shown, whether or not the password was correct.
             Select Case sApprovalType.ToUpper
                 Case eApprovalType.Pending.ToString.ToUpper

@@ -49,7 +49,7 @@ Public Class ProgramTests
         Assert.Equal(1, dt.Rows.Count)
         Assert.False(oValidations.IsExistingUser("nobody"))
         Assert.True(oValidations.CreateNewUser("Approvedone", "Approved#1", "Q", "A"))
-        Call New DLWriter("Tests").ExecuteTransactSQL("UPDATE UserMain SET ApprovalState = 'Approved' WHERE UserName = 'Approvedone'", DLWriter.eTransactSQL.Update)
+        DataAccessTests.Query("UPDATE UserMain SET ApprovalState = @p0 WHERE UserName = @p1", "Approved", "Approvedone")
         dt = New DataTable
         Assert.True(oValidations.ValidateCredentials(dt, "approvedone", "Approved#1"))
         Assert.Equal("Approved", dt.Rows(0)("ApprovalState"))
@@ -131,6 +131,7 @@ Public Class ProgramTests
         Dim dt As DataTable = CType(f.lstSuggestions.DataSource, DataTable)
         Assert.Equal({"Suggested One", "Suggested Two"}, dt.Rows.Cast(Of DataRow).Select(Function(r) r("Title").ToString).ToArray())
         Assert.Contains("SELECT DISTINCT Title", f.sSuggestionSQL)
+        f.Dispose()
     End Sub
 
     <Fact>

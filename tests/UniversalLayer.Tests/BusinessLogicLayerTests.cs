@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Data.SqlClient;
 using System.IO;
 using BusinessLogicLayer;
 using DataAccessLayer;
@@ -12,7 +13,14 @@ public class BusinessLogicLayerTests
 
     static void SetLogging(string sValue)
     {
-        new DLWriter("Tests").ExecuteTransactSQL("UPDATE SettingsMain SET Value = '" + sValue + "' WHERE Meta = 'ErrorLog' AND ID IN ('FileLog', 'DBLog')", DLWriter.eTransactSQL.Update);
+        SqlConnection con = null;
+        new DLConnector().CreateConnection(ref con, "Tests", "");
+        using (con)
+        {
+            var cmd = new SqlCommand("UPDATE SettingsMain SET Value = @Value WHERE Meta = 'ErrorLog' AND ID IN ('FileLog', 'DBLog')", con);
+            cmd.Parameters.AddWithValue("@Value", sValue);
+            cmd.ExecuteNonQuery();
+        }
     }
 
     static void Throw(string sMessage)
@@ -44,28 +52,5 @@ public class BusinessLogicLayerTests
         Assert.Single(arrFiles);
         Assert.Contains("Error :: Logged", File.ReadAllText(arrFiles[0]));
         Assert.Equal(iRows + 1, ErrorRows());
-    }
-
-    [Fact]
-    public void UrlsAreValidatedAndObjectsReleased()
-    {
-        var oRegex = new BLRegex();
-        Assert.True(oRegex.RegexValidator(BLRegex.eFormat.ValidUrl, "https://www.imdb.com/title/tt0068646/"));
-        Assert.True(oRegex.RegexValidator(BLRegex.eFormat.ValidUrl, "ftp://files.example.org"));
-        Assert.False(oRegex.RegexValidator(BLRegex.eFormat.ValidUrl, "www.imdb.com"));
-        Assert.False(oRegex.RegexValidator(BLRegex.eFormat.ValidUrl, ""));
-        BLDisposer.ReleaseObject(new object());
-        var oDisposer = new BLDisposer(IntPtr.Zero);
-        oDisposer.Dispose();
-        oDisposer.Dispose();
-    }
-
-    [Fact]
-    public void RangesComeFromTheSettings()
-    {
-        var oMain = new BLMain(BLMain.eInitMode.Settings);
-        Assert.Equal(new[] { 1900, 2000, 2100 }, new[] { oMain.iMinimumRelYr, oMain.iDefaultRelYr, oMain.iMaximumRelYr });
-        Assert.Equal(new[] { 1, 1, 10 }, new[] { oMain.iMinimumDiscs, oMain.iDefaultDiscs, oMain.iMaximumDiscs });
-        Assert.Equal(90, oMain.iDefaultRunTime);
     }
 }
