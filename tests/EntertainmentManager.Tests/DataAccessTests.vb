@@ -78,7 +78,6 @@ Public Class DataAccessTests
         File.WriteAllText(sPath, DLMain.sWatchlistColumns & vbLf & "tt0000001,5,7.5,10" & vbLf & "tt0000002,9,8.1,10" & vbLf)
         Dim lstShown As List(Of String) = DialogCloser.Run(Sub() Call New DLWriter("Tests").WatchlistUpdateToDB(sPath))
         Assert.Contains("2 records updated successfully..", lstShown(0))
-        Dim oReader As New DLReader("Tests")
         Assert.Equal(7.0, Query("SELECT CustomRating FROM EntertainmentMain WHERE IMDbCode = @p0", "tt0000001")("CustomRating"))
         Assert.Equal(9.0, Query("SELECT CustomRating FROM EntertainmentMain WHERE IMDbCode = @p0", "tt0000002")("CustomRating"))
         Assert.Equal(8.1, Query("SELECT IMDbRating FROM EntertainmentMain WHERE IMDbCode = @p0", "tt0000002")("IMDbRating"))

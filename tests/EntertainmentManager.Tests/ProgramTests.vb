@@ -17,6 +17,11 @@ Public Class ProgramTests
         Return f
     End Function
 
+    ' Raises a control's event as Windows Forms does, through its protected On... method.
+    Private Shared Sub Raise(ByVal oControl As Control, ByVal sMethod As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(sMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oControl, {e})
+    End Sub
+
     Friend Shared Function Titles(ByVal f As frmEntertainmentMgr) As List(Of String)
         Return f.dtSearch.Rows.Cast(Of DataRow).Select(Function(r) r("Title").ToString).OrderBy(Function(s) s).ToList()
     End Function
@@ -124,9 +129,9 @@ Public Class ProgramTests
         f.srchCollection.Text = "Suggest Col"
         f.srchKeyword.Text = "Suggeste"
         ' A key typed into the box: KeyPress before the text holds it, KeyUp after.
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.srchKeyword.TextBox, {New KeyPressEventArgs("d"c)})
+        Raise(f.srchKeyword.TextBox, "OnKeyPress", New KeyPressEventArgs("d"c))
         f.srchKeyword.Text &= "d"
-        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.srchKeyword.TextBox, {New KeyEventArgs(Keys.D)})
+        Raise(f.srchKeyword.TextBox, "OnKeyUp", New KeyEventArgs(Keys.D))
         Assert.True(f.lstSuggestions.Visible)
         Dim dt As DataTable = CType(f.lstSuggestions.DataSource, DataTable)
         Assert.Equal({"Suggested One", "Suggested Two"}, dt.Rows.Cast(Of DataRow).Select(Function(r) r("Title").ToString).ToArray())
@@ -152,7 +157,7 @@ Public Class ProgramTests
         Assert.Equal("http://www.imdb.com/title/tt0000099", f.lnkIMDb.Text)
         Assert.Equal(1, f.gridWatchlist.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
         Assert.False(f.btnWatchlistAdd.Enabled)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.lblDirector, {EventArgs.Empty})
+        Raise(f.lblDirector, "OnClick", EventArgs.Empty)
         Assert.Equal("Director", f.srchCategory.Text)
         Assert.Equal({"Previewed", "Previewed Too"}, Titles(f))
         Call New GUIPopulator(f).FillPreview(f, Nothing)
