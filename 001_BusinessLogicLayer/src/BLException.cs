@@ -72,8 +72,8 @@ namespace BusinessLogicLayer
                 oSettings = null;
             }
 
-            // Notes are only asked for when a display was requested; otherwise any earlier value
-            // stays in the static field.
+            // Notes are only asked for when a display was requested; otherwise none are logged.
+            sNotesComments = null;
             if (bDisplayErrorMessage)
                 sNotesComments = VB.Interaction.InputBox("Please input your Notes and Comments..\r\n(1000 characters allowed)", "Notes and Comments", sInitiatorMethod);
 
@@ -144,8 +144,10 @@ namespace BusinessLogicLayer
                 oFileLog.CustomLocation = sPath;
                 oFileLog.BaseFileName = sLogFileName;
 
-                // Gives the full path that the listener builds from the location and base name.
+                // Gives the full path that the listener builds from the location and base name;
+                // reading it opens the listener's file, which is closed again at once.
                 sLogFileName = oFileLog.FullLogFileName;
+                oFileLog.Close();
 
                 if (ULMain.IsDirectoryExists(sPath, false) == false)
                     System.IO.Directory.CreateDirectory(sPath);

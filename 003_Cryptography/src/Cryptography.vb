@@ -35,24 +35,26 @@ Public Class Cryptography
 
             enc = crpty.CreateEncryptor()
 
-            encBytes = ASCIIEncoding.ASCII.GetBytes(sIn)
+            encBytes = Encoding.UTF8.GetBytes(sIn)
             Return Convert.ToBase64String(enc.TransformFinalBlock(encBytes, 0, encBytes.Length))
 
         Finally
-            crpty = Nothing
-            hash = Nothing
-            enc = Nothing
+            If enc IsNot Nothing Then enc.Dispose()
+            crpty.Dispose()
+            hash.Dispose()
             encBytes = Nothing
         End Try
     End Function
 
     Public Function EncryptTripleDES(ByVal sIn As String, _
                                      ByVal sApplicationKey As String) As String
+        Dim sInstanceKey As String = sEncryptionKey
         Try
             If sApplicationKey.Trim() = "" Then sApplicationKey = sDefaultKey
             sEncryptionKey = sApplicationKey
             Return EncryptTripleDES(sIn)
         Finally
+            sEncryptionKey = sInstanceKey
             sIn = Nothing
             sApplicationKey = Nothing
         End Try
@@ -73,22 +75,24 @@ Public Class Cryptography
             dec = crpty.CreateDecryptor()
 
             decBytes = Convert.FromBase64String(sOut)
-            Return ASCIIEncoding.ASCII.GetString(dec.TransformFinalBlock(decBytes, 0, decBytes.Length))
+            Return Encoding.UTF8.GetString(dec.TransformFinalBlock(decBytes, 0, decBytes.Length))
         Finally
-            crpty = Nothing
-            hash = Nothing
-            dec = Nothing
+            If dec IsNot Nothing Then dec.Dispose()
+            crpty.Dispose()
+            hash.Dispose()
             decBytes = Nothing
         End Try
     End Function
 
     Public Function DecryptTripleDES(ByVal sOut As String, _
                                      ByVal sApplicationKey As String) As String
+        Dim sInstanceKey As String = sEncryptionKey
         Try
             If sApplicationKey.Trim() = "" Then sApplicationKey = sDefaultKey
             sEncryptionKey = sApplicationKey
             Return DecryptTripleDES(sOut)
         Finally
+            sEncryptionKey = sInstanceKey
             sOut = Nothing
             sApplicationKey = Nothing
         End Try

@@ -134,7 +134,7 @@ Public Class SLMain
       astrCharTypes(2) = astrConsonants
       astrCharTypes(3) = astrNumerals
 
-      For i As Integer = 1 To iPswdLen
+      For i As Integer = 1 To Math.Max(iPswdLen, 7)
         iRandNum1 = CInt(GenerateRandomNumber()) Mod astrCharTypes.Length
         iRandNum2 = CInt(GenerateRandomNumber()) Mod astrCharTypes(iRandNum1).Length
         sPswd &= IIf(CInt(GenerateRandomNumber()) Mod 2 = 0, LCase(astrCharTypes(iRandNum1)(iRandNum2)), UCase(astrCharTypes(iRandNum1)(iRandNum2))).ToString

@@ -114,6 +114,7 @@ Public Class DLReader
 
         Try
             Dim sLine As String = sr.ReadLine
+            If sLine Is Nothing Then Exit Sub
             For Each sCell As String In sLine.Split(",")
                 dtTableCSV.Columns.Add(sCell)
             Next
@@ -360,7 +361,7 @@ Public Class DLReader
 
             CleanSQL(sCondition)
 
-            Dim sSQL As String = "SELECT PKey, SeriesParentPKey, SeriesID, SeriesTitle FROM SeriesDetailsView WHERE Status<>'d' and " & sCondition & " ORDER BY ACodec ASC"
+            Dim sSQL As String = "SELECT PKey, SeriesParentPKey, SeriesID, SeriesTitle FROM SeriesDetailsView WHERE Status<>'d' and " & sCondition & " ORDER BY SeriesTitle ASC"
             ExecuteSQL(sSQL, dtSeriesParent, "SeriesParent")
 
         Finally

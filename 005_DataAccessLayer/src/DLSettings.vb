@@ -10,7 +10,7 @@ Public Class DLSettings
     Private sMeta As String
     Private sID As String
     Private sValue As String
-    Private bDefaultValue As Boolean
+    Private sDefaultValue As String
     Private iSort As Int32
 
     Private dtSettingsMain As DataTable
@@ -60,12 +60,12 @@ Public Class DLSettings
         End Set
     End Property
 
-    Public Property cDefaultValue() As Boolean
+    Public Property cDefaultValue() As String
         Get
-            Return bDefaultValue
+            Return sDefaultValue
         End Get
-        Set(ByVal value As Boolean)
-            bDefaultValue = value
+        Set(ByVal value As String)
+            sDefaultValue = value
         End Set
     End Property
 
@@ -118,7 +118,7 @@ Public Class DLSettings
             Me.cMeta = drSettings("Meta").ToString
             Me.cID = drSettings("ID").ToString
             Me.cValue = drSettings("Value").ToString
-            Me.cDefaultValue = CType(drSettings("Value").ToString, Boolean)
+            Me.cDefaultValue = drSettings("DefaultValue").ToString
             Me.cSort = drSettings("Sort").ToString
 
         Finally
@@ -190,7 +190,7 @@ Public Class DLSettings
             If IsEmpty(sSort) Then sSort = "Meta ASC, ID ASC, Sort ASC"
 
             Dim sTableName As String = "SettingsMain" & IIf(IsEmpty(sMeta), "", "_" & sMeta & IIf(IsEmpty(sID), "", "_" & sID)).ToString
-            Dim sColumnsList As String = "Meta,ID,Value,DefaultValue,Sort"
+            Dim sColumnsList As String = "PKey,Meta,ID,Value,DefaultValue,Sort"
 
             CopyDataTable(dtSettingsMain, dtSettings, sCondiiton, sColumnsList, sTableName, True, sSort, False)
 

@@ -110,7 +110,7 @@ Public Class DLWriter
         Dim exWorkSheet As Microsoft.Office.Interop.Excel.Worksheet 'lets you control all aspects of a worksheet
 
         exApp = New Microsoft.Office.Interop.Excel.Application
-
+        Try
         exWorkBook = exApp.Workbooks.Add
         exWorkSheet = exWorkBook.ActiveSheet
         exWorkSheet.Name = iEntertainmentType.ToString
@@ -146,13 +146,16 @@ Public Class DLWriter
                 exWorkBook.SaveAs(sFilePath)
                 exApp.Workbooks.Open(sFilePath)
 
+                ' The saved workbook is left open in Excel for the user.
                 exApp.Visible = True
-                exApp.Quit()
+        End Select
+        Finally
+                If Not exApp.Visible Then exApp.Quit()
 
                 BLDisposer.ReleaseObject(exApp)
                 BLDisposer.ReleaseObject(exWorkBook)
                 BLDisposer.ReleaseObject(exWorkSheet)
-        End Select
+        End Try
 
     End Sub
 

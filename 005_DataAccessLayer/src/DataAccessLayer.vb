@@ -134,7 +134,7 @@ Public Class DLMain
         LastThursday = 105
         LastFriday = 106
         LastSaturday = 107
-        LastYear = 502
+        LastYear = -502
         LastMonth = -501
         NextMonth = 501
         NextYear = 502
@@ -202,18 +202,19 @@ Public Class DLMain
                 ' Details and Preview share one default setting. Grid and Splash each read their
                 ' own.
                 Case DLMain.ePosterParent.Details, DLMain.ePosterParent.Preview
-                    sPosterDirectory = CStr(DLSettings.FetchOneSetting(dtSettingsMain, "Poster", "Default", "")).TrimEnd("\"c)
+                    sPosterName = CStr(DLSettings.FetchOneSetting(dtSettingsMain, "Poster", "Default", "")).TrimEnd("\"c)
                 Case DLMain.ePosterParent.Grid
-                    sPosterDirectory = CStr(DLSettings.FetchOneSetting(dtSettingsMain, "Poster", "DefaultGrid", "")).TrimEnd("\"c)
+                    sPosterName = CStr(DLSettings.FetchOneSetting(dtSettingsMain, "Poster", "DefaultGrid", "")).TrimEnd("\"c)
                 Case DLMain.ePosterParent.Splash
-                    sPosterDirectory = CStr(DLSettings.FetchOneSetting(dtSettingsMain, "Splash", "Default", "")).TrimEnd("\"c)
+                    sPosterName = CStr(DLSettings.FetchOneSetting(dtSettingsMain, "Splash", "Default", "")).TrimEnd("\"c)
             End Select
 
-            ' The leading dot is removed because CreatePosterPath adds its own dot before the
-            ' extension.
+            ' The leading dot is removed because a dot is added before the extension below.
             sPosterExtension = CStr(DLSettings.FetchOneSetting(dtSettingsMain, "Poster", "Extension", "")).TrimStart("."c)
 
-            sPosterPath = DLMain.CreatePosterPath(dtSettingsMain, sPosterDirectory, sPosterName, iPosterParent, sPosterExtension)
+            ' The default poster is not looked for on disk, so a missing one is not fallen back from again.
+            sPosterDirectory = CStr(DLSettings.FetchOneSetting(dtSettingsMain, "Poster", "Path", ""))
+            sPosterPath = System.IO.Path.Combine(sPosterDirectory, sPosterName + "." + sPosterExtension)
 
         Finally
             'OtherwiseCleanup

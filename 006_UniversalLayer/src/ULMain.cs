@@ -212,10 +212,6 @@ namespace UniversalLayer
             {
                 case 8: //backspace
                 case 27: //escape
-                case 35:
-                case 36:
-                case 37:
-                case 39:
                 case 45:
                 case 46:
                     e.Handled = false;

@@ -26,10 +26,10 @@ Public Class MyFunctions
             If (split.Length >= nOccurence + 1) Then 'Check the string holds enough delimited values
                 Dim nCount As Integer = 0
                 For nCount = 0 To nOccurence - 1
-                    ' Each window covers one piece plus the next character, so nPos moves to the
-                    ' delimiter that ends that piece. For "a b c" with occurrence 2, nPos goes 2
+                    ' Each window covers the rest of the last delimiter, one piece and the next delimiter,
+                    ' so nPos moves to the delimiter that ends that piece. For "a b c" with occurrence 2, nPos goes 2
                     ' then 4, and the result is 5, where "c" starts.
-                    nPos += InStr(Mid(sStringToCheck, nPos + 1, Len(split(nCount)) + 1), cDelimiter)
+                    nPos += InStr(Mid(sStringToCheck, nPos + 1, Len(split(nCount)) + 2 * Len(cDelimiter) - 1), cDelimiter)
                 Next nCount
             Else 'Search occurence not valid
                 Dim sSuffix As String = ""
@@ -41,7 +41,7 @@ Public Class MyFunctions
                 MsgBox("Character does not occur for the " & sSuffix & " time!", MsgBoxStyle.OkOnly, "Error..")
                 Return (-1)
             End If
-            nPos += 1 'Increment to point past the delimiter
+            nPos += Len(cDelimiter) 'Increment to point past the delimiter
             Return (nPos) 'Return the result
         Catch ex As Exception
             ' Nothing here is the Integer value 0.
@@ -71,15 +71,15 @@ Public Class MyFunctions
                                 Return (Mid(sSourceString, nPos, iLength))
                             End If
                         Case 1 'Left
-                            ' nPos points one past the delimiter, so nPos - 2 is the length before
-                            ' it. For "a b c" with occurrence 2, Left(s, 3) gives "a b".
-                            Return (Left(sSourceString, nPos - 2))
+                            ' nPos points one past the delimiter, so nPos - Len(cDelimiter) - 1 is the
+                            ' length before it. For "a b c" with occurrence 2, Left(s, 3) gives "a b".
+                            Return (Left(sSourceString, nPos - Len(cDelimiter) - 1))
                     End Select
                 Case 2 'Right
                     ' Searching the reversed text counts occurrences from the end. For "a b c"
                     ' with occurrence 1, nPos is 3 and Right(s, 1) gives "c".
-                    nPos = InStrAtOccurence(StrReverse(sSourceString), nOccurence, cDelimiter)
-                    Return (Right(sSourceString, nPos - 2))
+                    nPos = InStrAtOccurence(StrReverse(sSourceString), nOccurence, StrReverse(cDelimiter))
+                    Return (Right(sSourceString, nPos - Len(cDelimiter) - 1))
             End Select
             Return ("")
         Catch ex As Exception

@@ -44,6 +44,9 @@ Public Class DataAccessTests
         Assert.Equal("jpg", DLSettings.FetchOneSetting(dtAll, "Poster", "Extension"))
         Assert.Equal("2", oSettings.FetchSettings("PswdMgmt", "EncryptionLevel", "", DLSettings.eSettingsReturnType.Value))
         Assert.Null(DLSettings.FetchOneSetting(dtAll, "Poster", "Missing"))
+        Dim arrPoster As DLSettings() = oSettings.FetchSettings("Poster")
+        Assert.Equal("img", arrPoster.Single(Function(o) o.cID = "Path").cDefaultValue)
+        Assert.True(arrPoster(0).cPKey > 0)
     End Sub
 
     <Fact>
@@ -62,6 +65,12 @@ Public Class DataAccessTests
         Dim iSerial As Integer = oReader.FetchNextSerial(eEntertainmentType.Muvee)
         Assert.Equal(oReader.ExecuteSQL("SELECT MAX(SerialNo) AS S FROM MuveeDetailsView")("S") + 1, iSerial)
         Assert.Equal(oReader.ExecuteSQL("SELECT MAX(PKey) AS P FROM EntertainmentMain")("P") + 1, oReader.FetchNextIdentity("EntertainmentMain"))
+        For Each sSeries As String In {"Zeta Lookup Series", "Alpha Lookup Series"}
+            Query("UPDATE EntertainmentMain SET SeriesTitle = @p0 WHERE PKey = @p1", sSeries, AddTitle(sSeries, "Ann Lee", "Lookup Volume", "Lookup Collection", 2000, "", 1))
+        Next
+        dt = New DataTable
+        oReader.FetchSeriesParent(dt)
+        Assert.Equal({"Alpha Lookup Series", "Zeta Lookup Series"}, From drRow In dt.Rows.Cast(Of DataRow) Select sTitle = drRow("SeriesTitle").ToString Where sTitle.EndsWith("Lookup Series"))
         Query("INSERT INTO PeopleMain (Name) VALUES (@p0)", "Lookup Person")
         dt = New DataTable
         oReader.FetchPeople(dt)
@@ -110,6 +119,9 @@ Public Class DataAccessTests
         Assert.Equal("MuveeDetailsView", DLMain.FetchDBViewName(eEntertainmentType.Muvee))
         Assert.Equal("SeriesDetailsView", DLMain.FetchDBViewName(eEntertainmentType.TVSeries))
         Assert.Equal(IO.Path.Combine("img", "DefaultPoster.jpg"), DLMain.CreatePosterPath(Nothing, "NoSuchPoster"))
+        Dim dtSettings As DataTable = New DLSettings(Nothing).FetchAllSettings()
+        dtSettings.Select("Meta = 'Poster' AND ID = 'Path'")(0)("Value") = "NoSuchFolder"
+        Assert.Equal(IO.Path.Combine("NoSuchFolder", "DefaultPoster.jpg"), DLMain.CreatePosterPath(dtSettings, "NoSuchPoster"))
         Assert.Equal(Today.AddDays(-1), oMain.FormatRelativeDates(DLMain.eRelativeDate.Yesterday).Date)
     End Sub
 

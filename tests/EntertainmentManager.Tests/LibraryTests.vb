@@ -10,6 +10,9 @@ Public Class LibraryTests
         Assert.Equal("c", oFunctions.StringAgainstDelimiter("a b c", MyFunctions.MyFunctions.Direction.Mid, 0, 2))
         Assert.Equal("c", oFunctions.StringAgainstDelimiter("a b c", MyFunctions.MyFunctions.Direction.Right, 0, 1))
         Assert.Equal(5, oFunctions.InStrAtOccurence("a b c", 2))
+        Assert.Equal(7, oFunctions.InStrAtOccurence("a, b, c", 2, ", "))
+        Assert.Equal("a, b", oFunctions.StringAgainstDelimiter("a, b, c", MyFunctions.MyFunctions.Direction.Left, 0, 2, ", "))
+        Assert.Equal("c", oFunctions.StringAgainstDelimiter("a, b, c", MyFunctions.MyFunctions.Direction.Right, 0, 1, ", "))
     End Sub
 
     <Fact>
@@ -31,6 +34,10 @@ Public Class LibraryTests
         Catch ex As System.Security.Cryptography.CryptographicException
         End Try
         Assert.NotEqual("Secret#1", sOther)
+        Assert.Equal("Café Noël", oCrypto.DecryptTripleDES(oCrypto.EncryptTripleDES("Café Noël")))
+        ' A keyed call leaves the instance's own key in place for the calls after it.
+        Assert.Equal("Secret#1", oCrypto.DecryptTripleDES(oCrypto.EncryptTripleDES("Secret#1", "OtherKey"), "OtherKey"))
+        Assert.Equal(sCipher, oCrypto.EncryptTripleDES("Secret#1"))
     End Sub
 
 End Class

@@ -61,6 +61,8 @@ public class UniversalLayerTests
         Assert.True(ULMain.IsKeyAllowed(ref e, eKeypressValidation.Numeric));
         e = new KeyPressEventArgs('7');
         Assert.False(ULMain.IsKeyAllowed(ref e, eKeypressValidation.Numeric));
+        e = new KeyPressEventArgs('#');
+        Assert.True(ULMain.IsKeyAllowed(ref e, eKeypressValidation.Numeric));
         e = new KeyPressEventArgs('\b');
         Assert.False(ULMain.IsKeyAllowed(ref e, eKeypressValidation.Numeric));
         e = new KeyPressEventArgs('a');
