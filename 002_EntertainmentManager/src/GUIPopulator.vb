@@ -689,7 +689,7 @@ Friend NotInheritable Class GUIPopulator
                 End If
                 
                 Select Case True
-                    Case True
+                    Case ULMain.InArray((New DataAccessLayer.DLMain).sFieldsNumeric, myFormMain.srchCategory.Text)
                         sCondition = sCondition & " and " & sCategory & " <> 0"
                 End Select
 
@@ -705,9 +705,9 @@ Friend NotInheritable Class GUIPopulator
 
                     sSearchSQL = "FROM (" & vbNewLine & "	SELECT DISTINCT A.* FROM (" & vbNewLine & "		SELECT WatchlistDetailsView.*" & vbNewLine & _
                      "		FROM WatchlistDetailsView " & vbNewLine & "		INNER JOIN JunctionEntityVolume ON WatchlistDetailsView.PKey = JunctionEntityVolume.EntertainmentPKey" & vbNewLine & _
-                     "		INNER JOIN Volume ON JunctionEntityVolume.VolumePKey = Volume.PKey" & vbNewLine & "		WHERE Volume.Title = " & QuoteSQLText(sSearchVolume) & vbNewLine & "	) AS A" & vbNewLine & _
+                     "		INNER JOIN Volume ON JunctionEntityVolume.VolumePKey = Volume.PKey" & vbNewLine & "		WHERE (Volume.Title = " & QuoteSQLText(sSearchVolume) & " OR " & QuoteSQLText(sSearchVolume) & " = '')" & vbNewLine & "	) AS A" & vbNewLine & _
                      "		INNER JOIN JunctionEntityCollection ON A.PKey = JunctionEntityCollection.EntertainmentPKey" & vbNewLine & "		INNER JOIN Collection ON JunctionEntityCollection.CollectionPKey = Collection.PKey" & _
-                     "			AND Collection.Title LIKE " & QuoteSQLText(sSearchCollection) & ") AS X WHERE " & sCondition & vbNewLine
+                     "			AND (Collection.Title LIKE " & QuoteSQLText(sSearchCollection) & " OR " & QuoteSQLText(sSearchCollection) & " = '')) AS X WHERE " & sCondition & vbNewLine
 
                     .sSearchSQL = sSelectSQL & " " & sSearchSQL
                     Call New DataAccessLayer.DLReader("GUIPopulator").ExecuteSQL(.sSearchSQL, .dtSearch, "Search")
@@ -775,7 +775,12 @@ Friend NotInheritable Class GUIPopulator
         Try
             If Not ULMain.IsEmpty(sClipboardText) Then My.Computer.Clipboard.SetText(sClipboardText)
             Threading.Thread.Sleep(200)
-            Process.Start(IO.Path.Combine(Application.StartupPath, "sqlformat.exe"))
+            Dim oFormatter As Process = Process.Start(IO.Path.Combine(Application.StartupPath, "sqlformat.exe"))
+            ' The formatter is waited for; the window keeps answering, as an X11 clipboard is read
+            ' from the program that set it.
+            While Not oFormatter.WaitForExit(50)
+                Application.DoEvents()
+            End While
             Return My.Computer.Clipboard.GetText()
         Finally
         End Try
@@ -1017,7 +1022,6 @@ Friend NotInheritable Class GUIPopulator
                             .picExistingUser.Visible = bSecAns
 
                             .progPasswordStrength.Value = .progPasswordStrength.Minimum + dBandWdth * (.progPasswordStrength.Maximum - .progPasswordStrength.Minimum)
-                            .Text = dBandWdth
                         Finally
                             bPswdMismtch = Nothing : bSecAns = Nothing
                             dBandWdth = 0

@@ -128,7 +128,7 @@ Partial Friend NotInheritable Class frmDetails
                 Dim sExt, sDefaultDir As String
 
                 Try
-                    Me.browsePoster.ShowDialog(Me)
+                    If Me.browsePoster.ShowDialog(Me) = DialogResult.OK Then sDefaultDir = Me.browsePoster.SelectedPath
 
                     ' set up poster selection dialogue
                     Me.openPoster.DefaultExt = IIf(Not ULMain.IsEmpty(sExt), sExt, "jpg").ToString

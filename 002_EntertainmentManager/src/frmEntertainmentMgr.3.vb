@@ -79,7 +79,6 @@ Partial Public NotInheritable Class frmEntertainmentMgr
             ' because the _BLDisposer field initializer has already created the window handle.
             frmSplash = New frmSplash(Me.dtSettingsMain)
             frmSplash.ShowDialog(Me)
-            frmSplash.Dispose()
 
         Catch ex As Exception
             MessageBox.Show( _
@@ -92,6 +91,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
             BLException.ThrowBLException(ex, _
                 "EntertainmentManager.frmEntertainmentMgr.New", False)
         Finally
+            If frmSplash IsNot Nothing Then frmSplash.Dispose()
             frmSplash = Nothing
             ' This runs whether or not the splash succeeded, so the disposer is released here on
             ' both paths.
@@ -155,8 +155,6 @@ Partial Public NotInheritable Class frmEntertainmentMgr
 
         _BLDisposer.Dispose()
         GC.Collect()
-        Me.Dispose()
-        Me.Finalize()
 
     End Sub
 

@@ -345,9 +345,8 @@ Partial Public NotInheritable Class frmEntertainmentMgr
         Try
             ' The whole search strip is enabled or disabled together with the menu check.
             mnuStripSearch.Enabled = mnuAllowSearch.Checked
-            ' The tooltip is rewritten only while checked, so the text it then gets always reads
-            ' "Click to disable Searchbar..".
-            If mnuAllowSearch.Checked Then mnuAllowSearch.ToolTipText = "Click to " & IIf(mnuAllowSearch.Checked, "disable", "enable").ToString & " Searchbar.."
+            ' The tooltip says what the next click does.
+            mnuAllowSearch.ToolTipText = "Click to " & IIf(mnuAllowSearch.Checked, "disable", "enable").ToString & " Searchbar.."
 
         Catch ex As Exception
             BLException.ThrowBLException(ex, "EntertainmentManager.frmEntertainmentMgr.mnuAllowSearch_Click", True)

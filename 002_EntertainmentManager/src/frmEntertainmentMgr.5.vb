@@ -156,8 +156,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
         Dim gp As GUIPopulator
         Dim sKey As String
         Try
-            ' No preview is loaded while any filter is unset. For example, Clear Filters sets the
-            ' collection to -1, and selection changes that follow it are ignored.
+            ' No preview is loaded while any filter is unset.
             If srchCategory.Text.Length = 0 OrElse srchComparator.Text.Length = 0 OrElse _
                 srchVolume.SelectedIndex = -1 OrElse _
                 srchCollection.SelectedIndex = -1 Then
@@ -355,13 +354,12 @@ Partial Public NotInheritable Class frmEntertainmentMgr
 
     Private Sub btnClearFilters_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClearFilters.Click
         Try
-            ' Category, comparator and volume go back to their first entries, while collection and
-            ' loaned are left unselected. A collection of -1 then suppresses preview loading in
-            ' grdMuvee_SelectionChanged.
+            ' Category, comparator, volume and collection go back to their first entries, while
+            ' loaned is left unselected.
             srchCategory.SelectedIndex = 0
             srchComparator.SelectedIndex = 0
             srchVolume.SelectedIndex = 0
-            srchCollection.SelectedIndex = -1
+            srchCollection.SelectedIndex = 0
             srchLoaned.SelectedIndex = -1
             ' If the box held text, clearing it fires one search through TextChanged.
             srchKeyword.Text = ""
@@ -474,6 +472,8 @@ Partial Public NotInheritable Class frmEntertainmentMgr
             ' The date is read before Dispose, while the form object is still intact.
             dt = f.dateSelected
             f.Dispose()
+            ' Closing the calendar without picking a day records nothing.
+            If f.DialogResult <> DialogResult.OK Then Exit Sub
             Try
                 ' A date picked as today is replaced by Now so the viewing time is kept. Any other
                 ' date is stored exactly as the calendar returned it.
@@ -566,7 +566,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
 
     Private Sub lstSuggestions_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstSuggestions.Click
         Dim gp As GUIPopulator
-        If lstSuggestions.Items.Count > 0 Then
+        If lstSuggestions.Items.Count > 0 AndAlso lstSuggestions.SelectedValue IsNot Nothing Then
             ' Copying the suggestion into the keyword box fires TextChanged and reruns the search
             ' before the suggestion display is refreshed.
             srchKeyword.Text = lstSuggestions.SelectedValue.ToString
@@ -632,7 +632,6 @@ Partial Public NotInheritable Class frmEntertainmentMgr
     End Sub
 
     Private Sub lstSuggestions_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstSuggestions.MouseWheel
-        MessageBox.Show("MouseWheel")
     End Sub
 
     Private Sub lstSuggestions_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstSuggestions.SelectedIndexChanged

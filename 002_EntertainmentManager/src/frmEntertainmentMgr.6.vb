@@ -60,7 +60,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
             .InitialDirectory = IO.Path.Combine(sApplicationPath, "files")
             ' The folder is created first so the dialog can open inside it.
             If Not UniversalLayer.ULMain.IsDirectoryExists(.InitialDirectory, False) Then Directory.CreateDirectory(.InitialDirectory)
-            .ShowDialog(Me)
+            If .ShowDialog(Me) <> DialogResult.OK Then Exit Sub
         End With
         Dim sFilePath = sfExportPath.FileName
 

@@ -684,7 +684,6 @@ Partial NotInheritable Class frmEntertainmentMgr
         '
         Me.mnuImportIMDbWatchlist.Image = CType(resources.GetObject("mnuImportIMDbWatchlist.Image"), System.Drawing.Image)
         Me.mnuImportIMDbWatchlist.Name = "mnuImportIMDbWatchlist"
-        Me.mnuImportIMDbWatchlist.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.W), System.Windows.Forms.Keys)
         Me.mnuImportIMDbWatchlist.Size = New System.Drawing.Size(199, 22)
         Me.mnuImportIMDbWatchlist.Text = "IMDb &Watchlist"
         '
@@ -938,8 +937,6 @@ Partial NotInheritable Class frmEntertainmentMgr
         '
         Me.mnuCorporate.Image = CType(resources.GetObject("mnuCorporate.Image"), System.Drawing.Image)
         Me.mnuCorporate.Name = "mnuCorporate"
-        Me.mnuCorporate.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Alt) _
-                    Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
         Me.mnuCorporate.Size = New System.Drawing.Size(229, 22)
         Me.mnuCorporate.Text = "Corporate Mail ID"
         '

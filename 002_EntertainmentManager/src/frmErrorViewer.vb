@@ -31,7 +31,7 @@ Partial Public NotInheritable Class frmErrorViewer
     End Sub
 
     Private Sub btnDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDetails.Click
-        Me.Height = IIf(bCollapsedDetails, iCollapsedHeight, iExpandedHeight)
+        Me.Height = IIf(bCollapsedDetails, iExpandedHeight, iCollapsedHeight)
         bCollapsedDetails = Not bCollapsedDetails
     End Sub
 

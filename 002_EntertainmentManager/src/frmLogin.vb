@@ -587,24 +587,23 @@ Friend NotInheritable Class frmLogin
             ' Closing tick the timer stops and the form is closed.
             Select Case iFormEvents
                 Case eFormEvents.Loading
-                    Me.Opacity = 0
+                    If iCurrentTick = 1 Then Me.Opacity = 0
                     If iCurrentTick >= iTickTransitions Then
-                        Me.Opacity = 100
+                        Me.Opacity = 1
                         tmrTransparency.Enabled = False
                     ElseIf iCurrentTick > 0 Then
-                        Me.Opacity += iSteps
+                        Me.Opacity += iSteps / 100
                     End If
                 Case eFormEvents.Closing
-                    Me.Opacity = 100
+                    If iCurrentTick = 1 Then Me.Opacity = 1
                     If iCurrentTick >= iTickTransitions Then
                         Me.Opacity = 0
                         tmrTransparency.Enabled = False
                         Me.Close()
                     ElseIf iCurrentTick > 0 Then
-                        Me.Opacity -= iSteps
+                        Me.Opacity -= iSteps / 100
                     End If
             End Select
-            lblUserName.Text = CStr(Me.Opacity)
         Catch ex As Exception
             BusinessLogicLayer.BLException.ThrowBLException(ex, "EntertainmentManager.frmLogin.tmrTransparency_Tick", True)
         End Try

@@ -17,7 +17,7 @@ Friend Class frmMultiSelector
                 ' The match ignores case, and each duplicate name in the list matches again,
                 ' sending another Down key.
                 If sTemp.ToString.ToLower = cmbItems.Text.ToLower Then
-                    cmbItems.SelectedIndex = cmbItems.Items.IndexOf(cmbItems.Text)
+                    cmbItems.SelectedIndex = cmbItems.Items.IndexOf(sTemp)
                     SendKeys.Send("{DOWN}")
                 End If
             Next

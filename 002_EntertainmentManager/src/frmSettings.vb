@@ -102,10 +102,11 @@ Friend NotInheritable Class frmSettings
                 MessageBox.Show("No errors found. Add code to write to DB.", "VALID data..")
             Else
                 ' If ValidateSettings returns False with an empty message, no dialog is shown and
-                ' the form still closes below.
+                ' the form still closes below; with errors it stays open for them to be corrected.
                 If Not IsEmpty(sErrorMsg) Then
                     sErrorMsg = "Settings could not be saved. Please correct the data and Save again.." & vbNewLine & vbNewLine & sErrorMsg
                     MessageBox.Show(sErrorMsg, "Error in data..")
+                    Exit Sub
                 End If
             End If
 

@@ -18,7 +18,7 @@ Public Class ProgramTests
     End Function
 
     ' Raises a control's event as Windows Forms does, through its protected On... method.
-    Private Shared Sub Raise(ByVal oControl As Control, ByVal sMethod As String, ByVal e As EventArgs)
+    Friend Shared Sub Raise(ByVal oControl As Control, ByVal sMethod As String, ByVal e As EventArgs)
         GetType(Control).GetMethod(sMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oControl, {e})
     End Sub
 
@@ -103,6 +103,7 @@ Public Class ProgramTests
         f.srchKeyword.Text = "chable"
         Assert.Equal({"Searchable Alpha", "Searchable Beta"}, Titles(f))
         Assert.Contains("WatchlistDetailsView", f.sSearchSQL)
+        Assert.DoesNotContain("Title <> 0", f.sSearchSQL)
         f.srchComparator.Text = "in"
         f.srchKeyword.Text = "'Searchable Alpha', 'Other Gamma'"
         Assert.Equal({"Other Gamma", "Searchable Alpha"}, Titles(f))
@@ -114,6 +115,12 @@ Public Class ProgramTests
         f.srchComparator.Text = ">"
         f.srchKeyword.Text = "2000"
         Assert.Equal({"Other Gamma", "Searchable Beta"}, Titles(f))
+        ' No volume or collection to select: every volume and collection.
+        f.srchVolume.ComboBox.DataSource = Nothing
+        f.srchCollection.ComboBox.DataSource = Nothing
+        Call New GUIPopulator(f).SearchResults(f)
+        Assert.Contains("Searchable Delta", Titles(f))
+        Assert.Contains("Searchable Epsilon", Titles(f))
         f.mnuToggleTVSeries.Checked = True
         Assert.Equal("Search Mode: TV Series", f.statusSearchMode.Text)
     End Sub
@@ -136,6 +143,10 @@ Public Class ProgramTests
         Dim dt As DataTable = CType(f.lstSuggestions.DataSource, DataTable)
         Assert.Equal({"Suggested One", "Suggested Two"}, dt.Rows.Cast(Of DataRow).Select(Function(r) r("Title").ToString).ToArray())
         Assert.Contains("SELECT DISTINCT Title", f.sSuggestionSQL)
+        ' A click on the list with nothing selected leaves the keyword as it is.
+        f.lstSuggestions.ClearSelected()
+        Raise(f.lstSuggestions, "OnClick", EventArgs.Empty)
+        Assert.Equal("Suggested", f.srchKeyword.Text)
         f.Dispose()
     End Sub
 
@@ -162,6 +173,11 @@ Public Class ProgramTests
         Assert.Equal({"Previewed", "Previewed Too"}, Titles(f))
         Call New GUIPopulator(f).FillPreview(f, Nothing)
         Assert.Equal("", f.txtTitle.Text)
+        ' Clear Filters selects the first volume and collection, and its first title is previewed.
+        DataAccessTests.AddTitle("Cleared", "Ian Jay", "0 Clear Vol", "0 Clear Col")
+        Call New GUIPopulator(f).InitializeFormMain(f)
+        f.btnClearFilters.PerformClick()
+        Assert.Equal("Cleared", f.txtTitle.Text)
     End Sub
 
 End Class

@@ -23,6 +23,9 @@ Public Class ToolTests
         Assert.True(f.btnWatchlistAdd.Enabled)
         Call New BLMain(BLMain.eInitMode.InitForAdd).WatchlistToday(iPKey.ToString, New DateTime(2026, 12, 5))
         Assert.Equal(2, DataAccessTests.Query("SELECT COUNT(*) AS N FROM WatchlistMain WHERE EntertainmentMainPKey = @p0 AND DateWatched IS NOT NULL", iPKey)("N"))
+        ' The calendar closed without a day picked records nothing.
+        Assert.Single(DialogCloser.Run(Sub() ProgramTests.Raise(f.btnWatchlistToday, "OnClick", EventArgs.Empty)))
+        Assert.Equal(2, DataAccessTests.Query("SELECT COUNT(*) AS N FROM WatchlistMain WHERE EntertainmentMainPKey = @p0 AND DateWatched IS NOT NULL", iPKey)("N"))
         Dim iShown As Integer
         DialogCloser.Run(Sub() f.mnuViewWatchlist.PerformClick(), Sub(d) iShown = CType(d, frmWatchlist).grdWatchlist.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Cells(2).Value.ToString = "To Watch / Hal Ives"))
         Assert.Equal(2, iShown)
@@ -36,6 +39,9 @@ Public Class ToolTests
         Dim sPath As String = Path.Combine(Path.GetTempPath(), "export.xlsx")
         Call New DLWriter("Tests").WriteXLS(sPath, dt, eEntertainmentType.Muvee)
         Assert.Equal({"Title" & vbTab & "Year", "Heat" & vbTab & "1995", "Ran" & vbTab & "1985"}, File.ReadAllLines(sPath))
+        ' The save dialog cancelled: nothing is exported.
+        Dim fMain As frmEntertainmentMgr = ProgramTests.NewMainForm()
+        Assert.Single(DialogCloser.Run(Sub() fMain.mnuExpMSExcel.PerformClick()))
     End Sub
 
     <Fact>
@@ -59,7 +65,7 @@ Public Class ToolTests
         Dim f As frmSettings = Nothing
         Dim lstShown As List(Of String) = DialogCloser.Run(Sub() f = New frmSettings(fMain))
         Assert.Equal("", String.Join("|", lstShown))
-        Assert.Contains("WatchlistDetailsView", f.rtbSearchSQL.Text)
+        Assert.Matches("[\r\n]WHERE", f.rtbSearchSQL.Text)
         f.dtSettingsMain = frmEntertainmentMgr.dtSettingsMain
         Call New GUIPopulator(f).InitializeFormSettings(f)
         Assert.Equal({1D, 1D, 10D}, {f.numNDiscsMin.Value, f.numNDiscsDef.Value, f.numNDiscsMax.Value})
@@ -74,6 +80,10 @@ Public Class ToolTests
         f.numRuntimeDef.Value = 50
         Assert.False(New GUIPopulator(f).ValidateSettings(f, sError))
         Assert.Contains("Default value of Runtime", sError)
+        ' Save with errors keeps the dialog open for them to be corrected.
+        lstShown = DialogCloser.Run(Sub() ProgramTests.Raise(f.btnSave, "OnClick", EventArgs.Empty))
+        Assert.Contains("Please correct the data", lstShown.Single())
+        Assert.False(f.IsDisposed)
     End Sub
 
     <Fact>
@@ -86,6 +96,20 @@ Public Class ToolTests
         f.srchKeyword.SelectionStart = 6 : f.srchKeyword.SelectionLength = 0
         Call New GUIPopulator(f).EditUtility(f, eClipboardOperation.Paste)
         Assert.Equal("fatherGod", f.srchKeyword.Text)
+    End Sub
+
+    <Fact>
+    Public Sub MainWindowClosesAndErrorViewerShowsDetails()
+        Dim f As frmEntertainmentMgr = ProgramTests.NewMainForm()
+        f.Show()
+        DialogCloser.Run(Sub() f.Close())
+        Assert.True(f.IsDisposed)
+        Dim fViewer As New frmErrorViewer(New InvalidOperationException("Viewed"), "Tests", "Tests", "")
+        fViewer.Show()
+        Dim iCollapsed As Integer = fViewer.Height
+        ProgramTests.Raise(fViewer.btnDetails, "OnClick", EventArgs.Empty)
+        Assert.True(fViewer.Height > iCollapsed)
+        fViewer.Dispose()
     End Sub
 
 End Class
@@ -114,6 +138,13 @@ Public Class DetailsFormTests
         f.btnClearLinkWiki.PerformClick()
         Assert.False(f.lnkWiki.Visible)
         f.btnDiscard.PerformClick()
+        ' The browse list takes a typed name whatever its case.
+        Dim fSelector As New frmMultiSelector
+        fSelector.cmbItems.Items.AddRange({"Alpha", "Beta"})
+        fSelector.Show()
+        DialogCloser.Run(Sub() fSelector.cmbItems.Text = "beta")
+        Assert.Equal("Beta", fSelector.cmbItems.SelectedItem)
+        fSelector.Dispose()
         Dim fSeries As New frmDetails With {.iEntertainmentType = eEntertainmentType.TVSeries}
         fSeries.Show()
         Assert.True(fSeries.pnlTVSeries.Enabled)
