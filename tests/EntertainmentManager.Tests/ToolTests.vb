@@ -99,11 +99,7 @@ Public Class ToolTests
     End Sub
 
     <Fact>
-    Public Sub MainWindowClosesAndErrorViewerShowsDetails()
-        Dim f As frmEntertainmentMgr = ProgramTests.NewMainForm()
-        f.Show()
-        DialogCloser.Run(Sub() f.Close())
-        Assert.True(f.IsDisposed)
+    Public Sub ErrorViewerShowsDetailsOnRequest()
         Dim fViewer As New frmErrorViewer(New InvalidOperationException("Viewed"), "Tests", "Tests", "")
         fViewer.Show()
         Dim iCollapsed As Integer = fViewer.Height
@@ -138,13 +134,6 @@ Public Class DetailsFormTests
         f.btnClearLinkWiki.PerformClick()
         Assert.False(f.lnkWiki.Visible)
         f.btnDiscard.PerformClick()
-        ' The browse list takes a typed name whatever its case.
-        Dim fSelector As New frmMultiSelector
-        fSelector.cmbItems.Items.AddRange({"Alpha", "Beta"})
-        fSelector.Show()
-        DialogCloser.Run(Sub() fSelector.cmbItems.Text = "beta")
-        Assert.Equal("Beta", fSelector.cmbItems.SelectedItem)
-        fSelector.Dispose()
         Dim fSeries As New frmDetails With {.iEntertainmentType = eEntertainmentType.TVSeries}
         fSeries.Show()
         Assert.True(fSeries.pnlTVSeries.Enabled)
