@@ -147,6 +147,7 @@ Public Class ProgramTests
         f.lstSuggestions.ClearSelected()
         Raise(f.lstSuggestions, "OnClick", EventArgs.Empty)
         Assert.Equal("Suggested", f.srchKeyword.Text)
+        Assert.Empty(DialogCloser.Run(Sub() Raise(f.lstSuggestions, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 0, 0, -120))))
         f.Dispose()
     End Sub
 
