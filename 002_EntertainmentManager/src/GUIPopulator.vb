@@ -689,7 +689,7 @@ Friend NotInheritable Class GUIPopulator
                 End If
                 
                 Select Case True
-                    Case ULMain.InArray((New DataAccessLayer.DLMain).sFieldsNumeric, myFormMain.srchCategory.Text)
+                    Case ULMain.InArray(CStr(DataAccessLayer.DLSettings.FetchOneSetting(frmEntertainmentMgr.dtSettingsMain, "Fields", "Numeric")), myFormMain.srchCategory.Text)
                         sCondition = sCondition & " and " & sCategory & " <> 0"
                 End Select
 
