@@ -56,26 +56,24 @@ Public Class MyFunctions
                                            Optional ByVal cDelimiter As String = " ") As String
 
         Dim nPos As Integer = 1 'Holds the position used for left, middle or right case
-        Dim i As Integer = 0
         Try
-            i = enumDirection
-            Select Case i
-                Case 0, 1
+            Select Case enumDirection
+                Case Direction.Mid, Direction.Left
                     nPos = InStrAtOccurence(sSourceString, nOccurence, cDelimiter)
-                    Select Case i
-                        Case 0 'Mid Case
+                    Select Case enumDirection
+                        Case Direction.Mid 'Mid Case
                             ' A length below 1 returns everything after the delimiter.
                             If (iLength < 1) Then 'Return all
                                 Return (Mid(sSourceString, nPos))
                             Else 'Return subset
                                 Return (Mid(sSourceString, nPos, iLength))
                             End If
-                        Case 1 'Left
+                        Case Direction.Left 'Left
                             ' nPos points one past the delimiter, so nPos - Len(cDelimiter) - 1 is the
                             ' length before it. For "a b c" with occurrence 2, Left(s, 3) gives "a b".
                             Return (Left(sSourceString, nPos - Len(cDelimiter) - 1))
                     End Select
-                Case 2 'Right
+                Case Direction.Right 'Right
                     ' Searching the reversed text counts occurrences from the end. For "a b c"
                     ' with occurrence 1, nPos is 3 and Right(s, 1) gives "c".
                     nPos = InStrAtOccurence(StrReverse(sSourceString), nOccurence, StrReverse(cDelimiter))
