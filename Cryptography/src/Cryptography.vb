@@ -24,23 +24,23 @@ Public Class Cryptography
         sEncryptionKey = sApplicationKey
     End Sub
     Public Function EncryptTripleDES(ByVal sIn As String) As String
-        Dim crpty As New TripleDESCryptoServiceProvider
+        Dim oTripleDES As New TripleDESCryptoServiceProvider
         Dim enc As ICryptoTransform
         Dim encBytes() As Byte
         Dim hash As New MD5CryptoServiceProvider
 
         Try
-            crpty.Key = hash.ComputeHash(ASCIIEncoding.ASCII.GetBytes(sEncryptionKey))
-            crpty.Mode = CipherMode.ECB
+            oTripleDES.Key = hash.ComputeHash(ASCIIEncoding.ASCII.GetBytes(sEncryptionKey))
+            oTripleDES.Mode = CipherMode.ECB
 
-            enc = crpty.CreateEncryptor()
+            enc = oTripleDES.CreateEncryptor()
 
             encBytes = Encoding.UTF8.GetBytes(sIn)
             Return Convert.ToBase64String(enc.TransformFinalBlock(encBytes, 0, encBytes.Length))
 
         Finally
             If enc IsNot Nothing Then enc.Dispose()
-            crpty.Dispose()
+            oTripleDES.Dispose()
             hash.Dispose()
             encBytes = Nothing
         End Try
@@ -63,22 +63,22 @@ Public Class Cryptography
 
     Public Function DecryptTripleDES(ByVal sOut As String) As String
 
-        Dim crpty As New TripleDESCryptoServiceProvider
+        Dim oTripleDES As New TripleDESCryptoServiceProvider
         Dim dec As ICryptoTransform
         Dim decBytes() As Byte
         Dim hash As New MD5CryptoServiceProvider
 
         Try
-            crpty.Key = hash.ComputeHash(ASCIIEncoding.ASCII.GetBytes(sEncryptionKey))
-            crpty.Mode = CipherMode.ECB
+            oTripleDES.Key = hash.ComputeHash(ASCIIEncoding.ASCII.GetBytes(sEncryptionKey))
+            oTripleDES.Mode = CipherMode.ECB
 
-            dec = crpty.CreateDecryptor()
+            dec = oTripleDES.CreateDecryptor()
 
             decBytes = Convert.FromBase64String(sOut)
             Return Encoding.UTF8.GetString(dec.TransformFinalBlock(decBytes, 0, decBytes.Length))
         Finally
             If dec IsNot Nothing Then dec.Dispose()
-            crpty.Dispose()
+            oTripleDES.Dispose()
             hash.Dispose()
             decBytes = Nothing
         End Try
