@@ -76,11 +76,11 @@ namespace UniversalLayer
         public static bool ConvertStringToBool(string sBoolFriendly)
         {
             string sCompare = sBoolFriendly.ToUpper();
-            if (sCompare == "Y" || sCompare == "YES" || sCompare == "TRUE" || sCompare == "1" || sCompare == "TRUE" || sCompare == "T")
+            if (sCompare == "Y" || sCompare == "YES" || sCompare == "TRUE" || sCompare == "1" || sCompare == "T")
             {
                 return true;
             }
-            else if (sCompare == "N" || sCompare == "NO" || sCompare == "FALSE" || sCompare == "0" || sCompare == "FALSE" || sCompare == "F")
+            else if (sCompare == "N" || sCompare == "NO" || sCompare == "FALSE" || sCompare == "0" || sCompare == "F")
             {
                 return false;
             }
@@ -116,14 +116,13 @@ namespace UniversalLayer
         /// </summary>
         public static eBooleanStyle GetBooleanTextType(string sBooleanText)
         {
-            string sBoolText = sBooleanText;
-            if (sBoolText == "True" || sBoolText == "False")
+            if (sBooleanText == "True" || sBooleanText == "False")
                 return eBooleanStyle.BoolText;
-            if (sBoolText == "1" || sBoolText == "0")
+            if (sBooleanText == "1" || sBooleanText == "0")
                 return eBooleanStyle.Int;
-            if (sBoolText == "Y" || sBoolText == "N")
+            if (sBooleanText == "Y" || sBooleanText == "N")
                 return eBooleanStyle.Chr;
-            if (sBoolText == "Yes" || sBoolText == "No")
+            if (sBooleanText == "Yes" || sBooleanText == "No")
                 return eBooleanStyle.FullText;
             return eBooleanStyle.Int;
         }

@@ -160,7 +160,7 @@ namespace UniversalLayer
 
         public static bool InArray(string[] arrItems, string sItem, CompareMethod iCompareMethod = CompareMethod.Binary)
         {
-            bool bReturn=false; string sTarget;
+            bool bReturn=false;
             try {
                 switch (iCompareMethod)
                 {
@@ -172,10 +172,9 @@ namespace UniversalLayer
                         // the same either way.
                         foreach (string sEach in arrItems)
                         {
-                            sTarget = sEach;
                             // Null entries are skipped. A null sItem throws here, and the catch
                             // below makes the result false.
-                            if (sTarget != null && sTarget.ToLower() == sItem.ToLower())
+                            if (sEach != null && sEach.ToLower() == sItem.ToLower())
                                 bReturn = true;
                         }
                         break;
