@@ -18,12 +18,12 @@ Public Class SLValidations
   End Sub
 
   Private Function CalculatePasswordStrength(ByVal sPassword As String) As Double
-    Dim iPswdStrength As Double
+    Dim dPswdStrength As Double
 
     Try
-      iPswdStrength = 0
-      If sPassword.Length > 6 Then iPswdStrength = 0.85
-      Return CDbl(Math.Round(iPswdStrength, 2))
+      dPswdStrength = 0
+      If sPassword.Length > 6 Then dPswdStrength = 0.85
+      Return Math.Round(dPswdStrength, 2)
     Finally
     End Try
 
@@ -58,10 +58,10 @@ Public Class SLValidations
         dtUserDetails = Nothing
         dtUserDetails = New DataTable
         oDLReader.ExecuteSQL("SELECT * FROM UserDetailsView WHERE UserName = '" & ULConverter.CleanSQL(sUserName) & "'", dtUserDetails, "Login")
-        Return (Not Equals(dtUserDetails.Rows.Count, 0))
+        Return (dtUserDetails.Rows.Count <> 0)
       Else
         'query the supplied DT
-        Return (Not Equals(dtUserDetails.Select("UserName = '" & ULConverter.CleanSQL(sUserName) & "'").Length, 0))
+        Return (dtUserDetails.Select("UserName = '" & ULConverter.CleanSQL(sUserName) & "'").Length <> 0)
       End If
     Finally
       oDLMain = Nothing
@@ -81,7 +81,7 @@ Public Class SLValidations
       oSLMain = New SLMain()
       oDLReader = New DLReader("BLMain")
       oDLReader.ExecuteSQL("SELECT * FROM UserDetailsView WHERE UserName = '" & ULConverter.CleanSQL(sUserName) & "'", dtLogin, "LoginAuthentication")
-      Return (Not Equals(dtLogin.Select("UserPassword = '" & ULConverter.CleanSQL(oSLMain.Encryptor(sPassword)) & "'").Length, 0))
+      Return (dtLogin.Select("UserPassword = '" & ULConverter.CleanSQL(oSLMain.Encryptor(sPassword)) & "'").Length <> 0)
     Finally
       oDLMain = Nothing
       oDLReader = Nothing
@@ -133,10 +133,10 @@ Public Class SLValidations
       oDLReader.ExecuteSQL("SELECT PKey, SecQues, SecAns FROM UserDetailsView WHERE UserName = '" & ULConverter.CleanSQL(sUserName) & "'", dtPasswordRetrieval, "PasswordRetrieval")
       iResultCtr = dtPasswordRetrieval.Rows.Count
       Select Case iResultCtr
-        Case Is = 0
+        Case 0
           Return 0
-        Case Is = 1
-          If (Equals(dtPasswordRetrieval.Select("SecQues = '" & ULConverter.CleanSQL(sSecQues) & "' AND SecAns = '" & ULConverter.CleanSQL(sSecAns) & "'").Length, 0)) Then
+        Case 1
+          If (dtPasswordRetrieval.Select("SecQues = '" & ULConverter.CleanSQL(sSecQues) & "' AND SecAns = '" & ULConverter.CleanSQL(sSecAns) & "'").Length = 0) Then
             Return 2
           Else
             Return 1
@@ -170,13 +170,13 @@ Public Class SLValidations
       sMessage = "User not identified!!" & vbNewLine & "Please correct or request for access.."
       dtPasswordRetrieval = New DataTable
       Select Case ValidateRetrieval(dtPasswordRetrieval, sUserName, sSecQues, sSecAns)
-        Case Is = 0
+        Case 0
           sMessage = "User not found!" & vbNewLine & "Please request for access.."
-        Case Is = 2
+        Case 2
           sMessage = "User found!" & vbNewLine & "Security details are incorrect.."
-        Case Is = 3
+        Case 3
           sMessage = "Multiple records found for the same User Name!!"
-        Case Is = 1
+        Case 1
           sDefaultPassword = CStr(DLSettings.FetchOneSetting(dtSettingsMain, "UserMgmt", "DefaultPassword", ""))
           iResult = oDLWriter.ResetUser(New SLMain().Encryptor(sDefaultPassword), dtPasswordRetrieval)
           sMessage = "Your password has been reset (without the quotes) and the same has also been copied to your clipboard..:" & vbNewLine & "'" & sDefaultPassword & "'" & _
@@ -268,7 +268,7 @@ Public Class SLValidations
                  Not ULMain.IsEmpty(sPassword) AndAlso _
                  bPasswordMatched AndAlso _
                  bValidity AndAlso _
-                 Not Equals(iSecQuesIndex, -1) AndAlso _
+                 iSecQuesIndex <> -1 AndAlso _
                  Not ULMain.IsEmpty(sSecAnswer))
       Return bResult
     Finally
@@ -287,7 +287,7 @@ Public Class SLValidations
       bResult = (bAddtnTrueCond AndAlso _
                  Not ULMain.IsEmpty(sUserName) AndAlso _
                  bValidity AndAlso _
-                 Not Equals(iSecQuesIndex, -1) AndAlso _
+                 iSecQuesIndex <> -1 AndAlso _
                  Not ULMain.IsEmpty(sSecAnswer))
       Return bResult
     Finally

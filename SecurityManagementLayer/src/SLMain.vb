@@ -90,7 +90,7 @@ Public Class SLMain
   End Function
 
   Friend Function FetchNewPassword() As String
-    Dim oValidations As New SLValidations
+    Dim oValidations As SLValidations
     Dim sPswd As String
 
     Try
