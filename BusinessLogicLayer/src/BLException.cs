@@ -40,12 +40,11 @@ namespace BusinessLogicLayer
                 //Determine the original caller of the method
                 oStackFrame = new System.Diagnostics.StackFrame(1, true);
                 // The passed-in name is always replaced by the name taken from the stack frame.
-                sInitiatorMethodName = null;
                 // Constructors report as ".ctor"; they are renamed to "New", so "Ns.Form1..ctor"
                 // becomes "Ns.Form1.New".
-                sInitiatorMethodName = string.Concat(oStackFrame.GetMethod().ReflectedType.FullName, ".", VB.Strings.Replace(oStackFrame.GetMethod().Name, ".ctor", "New", 1, -1, VB.CompareMethod.Binary));
+                sInitiatorMethodName = string.Concat(oStackFrame.GetMethod().ReflectedType.FullName, ".", VB.Strings.Replace(oStackFrame.GetMethod().Name, ".ctor", "New"));
                 // File and line are only filled in when debug symbols are available.
-                sFileDetails = string.Concat("File: ", oStackFrame.GetFileName(), "\r\nLine: ", VB.CompilerServices.Conversions.ToString(oStackFrame.GetFileLineNumber()));
+                sFileDetails = string.Concat("File: ", oStackFrame.GetFileName(), "\r\nLine: ", oStackFrame.GetFileLineNumber().ToString());
             }
             finally
             {
