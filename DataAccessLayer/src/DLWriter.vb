@@ -42,20 +42,20 @@ Public Class DLWriter
     ''' value outside the three cases runs nothing and returns 0.
     ''' </summary>
     Public Function ExecuteTransactSQL(ByVal sSQL As String, ByVal iTransactSQL As eTransactSQL, Optional ByVal bConfirmation As Boolean = False) As Integer
-        Dim sCmnd As SqlClient.SqlDataAdapter
-        sCmnd = New SqlClient.SqlDataAdapter
+        Dim da As SqlClient.SqlDataAdapter
+        da = New SqlClient.SqlDataAdapter
         Dim iAffectedRows As Integer
 
         Select Case iTransactSQL
             Case eTransactSQL.Insert
-                sCmnd.InsertCommand = New SqlClient.SqlCommand(sSQL, Me.con)
-                iAffectedRows = sCmnd.InsertCommand.ExecuteNonQuery
+                da.InsertCommand = New SqlClient.SqlCommand(sSQL, Me.con)
+                iAffectedRows = da.InsertCommand.ExecuteNonQuery
             Case eTransactSQL.Update
-                sCmnd.UpdateCommand = New SqlClient.SqlCommand(sSQL, Me.con)
-                iAffectedRows = sCmnd.UpdateCommand.ExecuteNonQuery
+                da.UpdateCommand = New SqlClient.SqlCommand(sSQL, Me.con)
+                iAffectedRows = da.UpdateCommand.ExecuteNonQuery
             Case eTransactSQL.Delete
-                sCmnd.DeleteCommand = New SqlClient.SqlCommand(sSQL, Me.con)
-                iAffectedRows = sCmnd.DeleteCommand.ExecuteNonQuery
+                da.DeleteCommand = New SqlClient.SqlCommand(sSQL, Me.con)
+                iAffectedRows = da.DeleteCommand.ExecuteNonQuery
         End Select
 
         ' The message appends "ed" to the enum name, so Update shows "Updated 3 rows". The "s" is
@@ -267,17 +267,17 @@ Public Class DLWriter
     End Sub
 
     Public Function ResetUser(ByVal sDefaultPswd As String, ByVal dtPasswordRetrieval As DataTable) As Integer
-        Dim iTestRowLimit As Integer
+        Dim iAffectedRows As Integer
         Dim cmd As SqlClient.SqlCommand
 
         Try
             cmd = New SqlClient.SqlCommand("UPDATE UserMain SET UserPassword = @UserPassword WHERE PKey = @PKey", Me.con)
             cmd.Parameters.AddWithValue("@UserPassword", sDefaultPswd)
             cmd.Parameters.AddWithValue("@PKey", CInt(dtPasswordRetrieval.Rows(0)("PKey")))
-            iTestRowLimit = cmd.ExecuteNonQuery()
-            Return iTestRowLimit
+            iAffectedRows = cmd.ExecuteNonQuery()
+            Return iAffectedRows
         Finally
-            iTestRowLimit = Nothing
+            iAffectedRows = Nothing
         End Try
     End Function
 
@@ -324,11 +324,11 @@ Public Class DLWriter
     End Sub
 
     Public Sub RegisterUser(ByVal sUserName As String, ByVal sPassword As String, ByVal sSecQues As String, ByVal sSecAns As String)
-        Dim sSQN As String
+        Dim sSQL As String
         Dim cmd As SqlClient.SqlCommand
         Try
-            sSQN = "INSERT INTO UserMain (UserName, UserPassword, SecQues, SecAns, ApprovalState) VALUES (@UserName, @UserPassword, @SecQues, @SecAns, @ApprovalState)"
-            cmd = New SqlClient.SqlCommand(sSQN, Me.con)
+            sSQL = "INSERT INTO UserMain (UserName, UserPassword, SecQues, SecAns, ApprovalState) VALUES (@UserName, @UserPassword, @SecQues, @SecAns, @ApprovalState)"
+            cmd = New SqlClient.SqlCommand(sSQL, Me.con)
             cmd.Parameters.AddWithValue("@UserName", sUserName)
             cmd.Parameters.AddWithValue("@UserPassword", sPassword)
             cmd.Parameters.AddWithValue("@SecQues", sSecQues)
@@ -336,7 +336,7 @@ Public Class DLWriter
             cmd.Parameters.AddWithValue("@ApprovalState", eApprovalType.Pending.ToString)
             cmd.ExecuteNonQuery()
         Finally
-            sSQN = Nothing
+            sSQL = Nothing
         End Try
     End Sub
 

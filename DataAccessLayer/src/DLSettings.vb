@@ -168,21 +168,21 @@ Public Class DLSettings
         Return FetchSettings("", "", "", eSettingsReturnType.DataTable)
     End Function
 
-    Public Function FetchSettings(ByVal sMeta As String, Optional ByVal sID As String = "", Optional ByVal sCondiiton As String = "", Optional ByVal iSettingsReutrnType As eSettingsReturnType = eSettingsReturnType.DLSettings) As Object
+    Public Function FetchSettings(ByVal sMeta As String, Optional ByVal sID As String = "", Optional ByVal sCondition As String = "", Optional ByVal iSettingsReturnType As eSettingsReturnType = eSettingsReturnType.DLSettings) As Object
         Dim oSettings() As DLSettings
         Dim dtSettings As New DataTable
         Dim sSort As String
         Try
-            If IsEmpty(sCondiiton) Then sCondiiton = "(1=1)"
+            If IsEmpty(sCondition) Then sCondition = "(1=1)"
 
             If IsEmpty(sMeta) Then
                 sSort = "Meta ASC, ID ASC, Sort ASC"
             Else
                 If IsEmpty(sID) Then
-                    sCondiiton = "Meta='" & sMeta & "' AND " & sCondiiton
+                    sCondition = "Meta='" & sMeta & "' AND " & sCondition
                     sSort = "Sort ASC"
                 Else
-                    sCondiiton = "Meta='" & sMeta & "' AND ID='" & sID & "' AND " & sCondiiton
+                    sCondition = "Meta='" & sMeta & "' AND ID='" & sID & "' AND " & sCondition
                     sSort = "Sort ASC"
                 End If
             End If
@@ -192,11 +192,11 @@ Public Class DLSettings
             Dim sTableName As String = "SettingsMain" & IIf(IsEmpty(sMeta), "", "_" & sMeta & IIf(IsEmpty(sID), "", "_" & sID)).ToString
             Dim sColumnsList As String = "PKey,Meta,ID,Value,DefaultValue,Sort"
 
-            CopyDataTable(dtSettingsMain, dtSettings, sCondiiton, sColumnsList, sTableName, True, sSort, False)
+            CopyDataTable(dtSettingsMain, dtSettings, sCondition, sColumnsList, sTableName, True, sSort, False)
 
             If Not IsEmpty(sMeta) And Not IsEmpty(sID) And dtSettings.Rows.Count <> 1 Then Return Nothing
 
-            Select Case iSettingsReutrnType
+            Select Case iSettingsReturnType
                 Case eSettingsReturnType.DLSettings
                     Dim iIndex As Int32
                     ReDim oSettings(dtSettings.Rows.Count - 1)

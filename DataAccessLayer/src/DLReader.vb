@@ -5,7 +5,6 @@ Imports System.IO
 Imports UniversalLayer.ULConverter
 Imports UniversalLayer.ULMain
 Imports BusinessLogicLayer.BLMain
-Imports BusinessLogicLayer.BLSettings
 Imports UniversalLayer.ULDataHandler
 
 
@@ -13,13 +12,13 @@ Public Class DLReader
 
     Dim con As SqlConnection
     Public Sub New(ByVal sMSG As String)
-        Dim c As DLConnector
+        Dim oDLConnector As DLConnector
         Try
-            c = New DLConnector
-            c.CreateConnection(con, sMSG, "")
+            oDLConnector = New DLConnector
+            oDLConnector.CreateConnection(con, sMSG, "")
 
         Finally
-            c = Nothing
+            oDLConnector = Nothing
         End Try
     End Sub
 
@@ -462,8 +461,8 @@ Public Class DLReader
     End Sub
 
     Public Function ReadFileFromDB(ByVal sCSVFullPath As String) As DataTable
-        Dim dtoutPut As DataTable
-        Return dtoutPut
+        Dim dtOutput As DataTable
+        Return dtOutput
     End Function
 
 End Class
