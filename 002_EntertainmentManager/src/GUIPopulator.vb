@@ -580,11 +580,11 @@ Friend NotInheritable Class GUIPopulator
     End Sub
 
     Friend Sub SearchSelected(ByRef myFormMain As frmEntertainmentMgr)
-        Dim bRes As DialogResult, sCatg As String = Nothing, sKeyw As String = Nothing
+        Dim dResult As DialogResult, sCatg As String = Nothing, sKeyw As String = Nothing
         Try
             With myFormMain
-                bRes = MessageBox.Show("Do you want to search this?", "", MessageBoxButtons.YesNo)
-                Select Case bRes
+                dResult = MessageBox.Show("Do you want to search this?", "", MessageBoxButtons.YesNo)
+                Select Case dResult
                     Case DialogResult.Yes
                         If .txtTitle.Focused Then
                             sCatg = "Title"

@@ -13,14 +13,14 @@ Partial Friend NotInheritable Class frmDetails
 
     Private Sub frmDetails_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim _c_GUI As GUIPopulator
+        Dim objGUI As GUIPopulator
 
         Try
             ' create the loader
-            _c_GUI = New GUIPopulator(Me)
+            objGUI = New GUIPopulator(Me)
 
             ' populate controls
-            _c_GUI.InitializeFormDetails(Me)             ' initialize in new record mode
+            objGUI.InitializeFormDetails(Me)             ' initialize in new record mode
 
 
         Catch _Ex As Exception
@@ -29,7 +29,7 @@ Partial Friend NotInheritable Class frmDetails
             ' half filled.
             Me.Close()
         Finally
-            _c_GUI = Nothing
+            objGUI = Nothing
         End Try
 
     End Sub
@@ -45,11 +45,11 @@ Partial Friend NotInheritable Class frmDetails
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
 
-        Dim c_Main As BLMain
+        Dim objBLMain As BLMain
 
         Try
             ' connect to the db, this is just makeshift as we disposed of the blmain object in main form
-            c_Main = New BLMain(BLMain.eInitMode.Normal)
+            objBLMain = New BLMain(BLMain.eInitMode.Normal)
 
             ' finally clean up controls and memory
             _BLDisposer.component = Me
@@ -61,7 +61,7 @@ Partial Friend NotInheritable Class frmDetails
         Catch _Ex As Exception
             BLException.ThrowBLException(_Ex, "EntertainmentManager.frmDetails.btnSave_Click", True)
         Finally
-            c_Main = Nothing
+            objBLMain = Nothing
         End Try
 
     End Sub
@@ -233,19 +233,19 @@ Partial Friend NotInheritable Class frmDetails
 
         End Sub
 
-        Private Sub lnkOfficialSite_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkOfficial.LinkClicked
+        Private Sub lnkOfficial_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkOfficial.LinkClicked
             ' The text is handed to the shell, which opens it with the default handler for its
             ' scheme.
             System.Diagnostics.Process.Start(Me.txtLinkOfficial.Text)
         End Sub
 
-        Private Sub lnkLINK_IMDBClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkIMDb.LinkClicked
+        Private Sub lnkIMDb_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkIMDb.LinkClicked
             ' The text is handed to the shell, which opens it with the default handler for its
             ' scheme.
             System.Diagnostics.Process.Start(Me.txtLinkIMDb.Text)
         End Sub
 
-        Private Sub lnkLINK_WIKIClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkWiki.LinkClicked
+        Private Sub lnkWiki_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkWiki.LinkClicked
             ' The text is handed to the shell, which opens it with the default handler for its
             ' scheme.
             System.Diagnostics.Process.Start(Me.txtLinkWiki.Text)

@@ -8,7 +8,7 @@ Option Compare Binary
 
 #Region " Imports "
 
-Imports EM.BLL
+Imports BusinessLogicLayer
 Imports System.Threading
 
 #End Region

@@ -222,7 +222,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
         End Try
     End Sub
 
-    Private Sub mnuWatchlistAddz(ByVal sender As Object, ByVal e As EventArgs) Handles mnuWatchlistAdd.Click
+    Private Sub mnuWatchlistAdd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuWatchlistAdd.Click
         ' The menu item forwards to the button handler so both share one behaviour.
         btnWatchlistAdd_Click(sender, e)
     End Sub
@@ -354,32 +354,32 @@ Partial Public NotInheritable Class frmEntertainmentMgr
     End Sub
 
     Private Sub mnuPeople_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuPeople.Click
-        Dim Script As frmPeople
+        Dim f As frmPeople
         Try
-            Script = New frmPeople
-            Script.ShowDialog(Me)
-            Script.Dispose()
+            f = New frmPeople
+            f.ShowDialog(Me)
+            f.Dispose()
         Catch ex As Exception
             BLException.ThrowBLException(ex, "EntertainmentManager.frmEntertainmentMgr.mnuPeople_Click", True)
         Finally
-            Script = Nothing
+            f = Nothing
             _BLDisposer.Dispose()
         End Try
     End Sub
 
     Private Sub mnuOptions_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuOptions.Click
-        Dim Script As frmSettings
+        Dim f As frmSettings
         Try
             ' The settings dialog receives this form as its owner-side reference, and the
             ' DataTable is assigned before the dialog is shown.
-            Script = New frmSettings(Me)
-            Script.dtSettingsMain = dtSettingsMain
-            Script.ShowDialog(Me)
-            Script.Dispose()
+            f = New frmSettings(Me)
+            f.dtSettingsMain = dtSettingsMain
+            f.ShowDialog(Me)
+            f.Dispose()
         Catch ex As Exception
             BLException.ThrowBLException(ex, "EntertainmentManager.frmEntertainmentMgr.mnuOptions_Click", True)
         Finally
-            Script = Nothing
+            f = Nothing
             _BLDisposer.Dispose()
         End Try
 
@@ -393,15 +393,15 @@ Partial Public NotInheritable Class frmEntertainmentMgr
     End Sub
 
     Private Sub mnuAbout_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuAbout.Click
-        Dim Script As frmAbout
+        Dim f As frmAbout
         Try
-            Script = New frmAbout
-            Script.ShowDialog(Me)
-            Script.Dispose()
+            f = New frmAbout
+            f.ShowDialog(Me)
+            f.Dispose()
         Catch ex As Exception
             BLException.ThrowBLException(ex, "EntertainmentManager.frmEntertainmentMgr.mnuAbout_Click", True)
         Finally
-            Script = Nothing
+            f = Nothing
             _BLDisposer.Dispose()
         End Try
     End Sub

@@ -465,7 +465,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
         Dim gp As GUIPopulator
         Try
             Dim dt As DateTime
-            Dim x As BLMain
+            Dim oBLMain As BLMain
             'check if seen today
             Dim f As New frmCalendar
             f.ShowDialog(Me)
@@ -480,14 +480,14 @@ Partial Public NotInheritable Class frmEntertainmentMgr
                 If dt.Date = Today.Date Then
                     dt = Now
                 End If
-                x = New BLMain(BusinessLogicLayer.BLMain.eInitMode.OpenToReadOnly)
+                oBLMain = New BLMain(BusinessLogicLayer.BLMain.eInitMode.OpenToReadOnly)
                 ' The key comes from the preview pane, so the entry applies to the title currently
                 ' previewed, not to the grid selection.
-                x.WatchlistToday(txtPreviewPKey.Text, dt)
+                oBLMain.WatchlistToday(txtPreviewPKey.Text, dt)
             Finally
                 ' Clears the reference even when WatchlistToday throws. The outer Catch then
                 ' reports the error.
-                x = Nothing
+                oBLMain = Nothing
             End Try
             gp = New GUIPopulator(Me)
             gp.FillPreviewWatchlist(Me, txtPreviewPKey.Text)
@@ -526,7 +526,7 @@ Partial Public NotInheritable Class frmEntertainmentMgr
             If f.grdWatchlist.RowCount > 0 Then
                 f.grdWatchlist.Rows(0).Selected = True
             End If
-            f.grdWatchlist.Enabled = Not Equals(f.grdWatchlist.RowCount, 0)
+            f.grdWatchlist.Enabled = f.grdWatchlist.RowCount <> 0
             ' CenterParent takes effect because the dialog is shown with Me as owner.
             f.StartPosition = FormStartPosition.CenterParent
             f.ShowDialog(Me)

@@ -15,7 +15,7 @@ Partial Public NotInheritable Class frmErrorViewer
     Private sExMethodName As String
     Private bCollapsedDetails As Boolean = True
     Private oException As Exception
-    Private Sub frmExceptionViewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmErrorViewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Height = iCollapsedHeight
     End Sub
 

@@ -479,14 +479,14 @@ Friend NotInheritable Class frmLogin
 
 
     Private Sub btnChngDefPswdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChngDefPswdOK.Click
-        Dim oBLMAIN As SecurityManagementLayer.SLValidations
+        Dim oBL As SecurityManagementLayer.SLValidations
         Try
-            oBLMAIN = New SecurityManagementLayer.SLValidations
+            oBL = New SecurityManagementLayer.SLValidations
             ' This Try has no Catch, so unlike the other handlers, an error here is not passed to
             ' ThrowBLException and goes to the application's unhandled-exception handling.
-            oBLMAIN.ChangeDefaultPassword(txtUserName.Text)
+            oBL.ChangeDefaultPassword(txtUserName.Text)
         Finally
-            oBLMAIN = Nothing
+            oBL = Nothing
         End Try
     End Sub
 
