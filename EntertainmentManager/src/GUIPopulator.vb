@@ -990,10 +990,10 @@ Friend NotInheritable Class GUIPopulator
     End Sub
 
     Friend Shared Function FetchRandomSplashImage(ByRef sSplashImgLocation As String, ByVal dtSettingsMain As DataTable) As String
-        Dim rand As Random, iRandomImageCount As String
+        Dim rand As Random, iRandomImageCount As Integer
         Try
             rand = New Random(CInt((DateTime.Now.Ticks Mod Integer.MaxValue)))
-            iRandomImageCount = CType(rand.Next(0, 29), String)
+            iRandomImageCount = rand.Next(0, 29)
             Return sSplashImgLocation
         Finally
             rand = Nothing
